@@ -1,0 +1,5 @@
+Partial Class frmWordFinder
+    Inherits System.Windows.Forms.Form
+
+
+End Class

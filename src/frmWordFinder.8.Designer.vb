@@ -1,0 +1,4 @@
+Partial Class frmWordFinder
+    Inherits System.Windows.Forms.Form
+
+End Class
