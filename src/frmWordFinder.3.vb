@@ -202,7 +202,7 @@ Partial Public Class frmWordFinder
 		' Hex is padded to four digits, so 100 gives 0064. Every range on this form stays below
 		' 10000 hex, so Right never cuts a digit. Writing the hex box runs its TextChanged, which
 		' refreshes the result again.
-		txtHexWordInputMcpplus.Text = Right("0000" & Hex(txtDecWordInputMcpplus.Text), 4)
+		txtHexWordInputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordInputMcpplus.Text), 4)
 	End Sub
 	
 	Private Sub txtDecWordInputMcpplus_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordInputMcpplus.MouseDown
@@ -240,7 +240,7 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordAnalogInputMcpplus.Text) Mod 2 = 0 Then txtDecWordAnalogInputMcpplus.Text = CInt(txtDecWordAnalogInputMcpplus.Text) + 1
 		txtDecWordAnalogInputMcpplus.Text = CInt(txtDecWordAnalogInputMcpplus.Text)
 		
-		txtHexWordAnalogInputMcpplus.Text = Right("0000" & Hex(txtDecWordAnalogInputMcpplus.Text), 4)
+		txtHexWordAnalogInputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordAnalogInputMcpplus.Text), 4)
 		
 	End Sub
 	
@@ -274,7 +274,7 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordCounterInputMcpplus.Text) Mod 2 = 0 Then txtDecWordCounterInputMcpplus.Text = CInt(txtDecWordCounterInputMcpplus.Text) + 1
 		txtDecWordCounterInputMcpplus.Text = CInt(txtDecWordCounterInputMcpplus.Text)
 		
-		txtHexWordCounterInputMcpplus.Text = Right("0000" & Hex(txtDecWordCounterInputMcpplus.Text), 4)
+		txtHexWordCounterInputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordCounterInputMcpplus.Text), 4)
 	End Sub
 	
 	Private Sub txtDecWordCounterInputMcpplus_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordCounterInputMcpplus.MouseDown
@@ -305,7 +305,7 @@ Partial Public Class frmWordFinder
 		' Typing allows 1 to 256; on leave the floor is 130 (0082).
 		If Val(txtDecWordOutputMcpplus.Text) < 130 Then txtDecWordOutputMcpplus.Text = 130
 		
-		txtHexWordOutputMcpplus.Text = Right("0000" & Hex(txtDecWordOutputMcpplus.Text), 4)
+		txtHexWordOutputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordOutputMcpplus.Text), 4)
 	End Sub
 	
 	Private Sub txtDecWordOutputMcpplus_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordOutputMcpplus.MouseDown
@@ -348,7 +348,7 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordVirtualMcpplus.Text) < 1 Then txtDecWordVirtualMcpplus.Text = 1
 		If Val(txtDecWordVirtualMcpplus.Text) > 638 Then txtDecWordVirtualMcpplus.Text = 638
 		
-		txtHexWordVirtualMcpplus.Text = Right("0000" & Hex(txtDecWordVirtualMcpplus.Text), 4)
+		txtHexWordVirtualMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordVirtualMcpplus.Text), 4)
 		
 		' TextChanged can fire while the controls are still being set up, before the form has a
 		' window handle; the refresh waits until the handle exists.
@@ -418,7 +418,7 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordCounterMcpplus.Text) < 1 Then txtDecWordCounterMcpplus.Text = 1
 		If Val(txtDecWordCounterMcpplus.Text) > 1792 Then txtDecWordCounterMcpplus.Text = 1792
 		
-		txtHexWordCounterMcpplus.Text = Right("0000" & Hex(txtDecWordCounterMcpplus.Text), 4)
+		txtHexWordCounterMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordCounterMcpplus.Text), 4)
 		
 		If Me.IsHandleCreated Then
 			If Not smnuFinderWord.Checked Then
