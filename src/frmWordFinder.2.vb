@@ -90,7 +90,7 @@ Partial Public Class frmWordFinder
 			txtDecWordCounterInputMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtHexWordCounterInputMcpplus.ReadOnly = True
 			txtHexWordCounterInputMcpplus.BackColor = System.Drawing.Color.Cyan
-			UpdateResultCounterInputMcpplus(txtCounterInputMcpplus.Text, 0)
+			UpdateResultCounterInputMcpplus(txtCounterInputMcpplus.Text, txtChannelCounterInputMcpplus.Text)
 			txtOutputMcpplus.ReadOnly = False
 			txtOutputMcpplus.BackColor = System.Drawing.Color.White
 			txtDecWordOutputMcpplus.ReadOnly = True

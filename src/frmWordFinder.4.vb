@@ -429,7 +429,7 @@ Partial Public Class frmWordFinder
         If smnuFinderWord.Checked = True Then Exit Sub
         '------------------------------------------
         ' word output Dfcp
-        If Val("&H" & txtHexWordOutputDfcp.Text) > &H2FF Then txtHexWordOutputDfcp.Text = "02FF"
+        If Val("&H" & txtHexWordOutputDfcp.Text & "&") > &H2FF Then txtHexWordOutputDfcp.Text = "02FF"
         '------------------------------------------
         Call UpdateResultOutputDfcp(CInt(Val("&H" & txtHexWordOutputDfcp.Text & "&")))
         '------------------------------------------
