@@ -19,7 +19,7 @@ Partial Public Class frmWordFinder
 			txtDecWordInputMcpplus.BackColor = System.Drawing.Color.White
 			txtHexWordInputMcpplus.ReadOnly = False
 			txtHexWordInputMcpplus.BackColor = System.Drawing.Color.White
-			UpdateResultInputMcpplus(txtDecWordInputMcpplus.Text)
+			UpdateResultInputMcpplus(Val(txtDecWordInputMcpplus.Text))
 			txtAnalogInputMcpplus.ReadOnly = True
 			txtAnalogInputMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtChannelAnalogInputMcpplus.ReadOnly = True
@@ -30,7 +30,7 @@ Partial Public Class frmWordFinder
 			txtHexWordAnalogInputMcpplus.BackColor = System.Drawing.Color.White
 			' In the word-to-address direction the channel argument is passed as 0; the opposite
 			' branch passes the channel field instead.
-			UpdateResultAnalogInputMcpplus(txtDecWordAnalogInputMcpplus.Text, 0)
+			UpdateResultAnalogInputMcpplus(Val(txtDecWordAnalogInputMcpplus.Text), 0)
 			txtCounterInputMcpplus.ReadOnly = True
 			txtCounterInputMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtChannelCounterInputMcpplus.ReadOnly = True
@@ -39,14 +39,14 @@ Partial Public Class frmWordFinder
 			txtDecWordCounterInputMcpplus.BackColor = System.Drawing.Color.White
 			txtHexWordCounterInputMcpplus.ReadOnly = False
 			txtHexWordCounterInputMcpplus.BackColor = System.Drawing.Color.White
-			UpdateResultCounterInputMcpplus(txtDecWordCounterInputMcpplus.Text, 0)
+			UpdateResultCounterInputMcpplus(Val(txtDecWordCounterInputMcpplus.Text), 0)
 			txtOutputMcpplus.ReadOnly = True
 			txtOutputMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtDecWordOutputMcpplus.ReadOnly = False
 			txtDecWordOutputMcpplus.BackColor = System.Drawing.Color.White
 			txtHexWordOutputMcpplus.ReadOnly = False
 			txtHexWordOutputMcpplus.BackColor = System.Drawing.Color.White
-			UpdateResultOutputMcpplus(txtDecWordOutputMcpplus.Text)
+			UpdateResultOutputMcpplus(Val(txtDecWordOutputMcpplus.Text))
 			txtVirtualMcpplus.ReadOnly = True
 			txtVirtualMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtDecWordVirtualMcpplus.ReadOnly = False
@@ -57,14 +57,14 @@ Partial Public Class frmWordFinder
 			txtBitVirtualMcpplus.BackColor = System.Drawing.Color.White
 			' The first argument carries the virtual number and the last two the word and bit.
 			' Whichever side is not the source is passed as 0.
-			UpdateResultVirtualMcpplus(0, txtDecWordVirtualMcpplus.Text, txtBitVirtualMcpplus.Text)
+			UpdateResultVirtualMcpplus(0, Val(txtDecWordVirtualMcpplus.Text), Val(txtBitVirtualMcpplus.Text))
 			txtCounterMcpplus.ReadOnly = True
 			txtCounterMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtDecWordCounterMcpplus.ReadOnly = False
 			txtDecWordCounterMcpplus.BackColor = System.Drawing.Color.White
 			txtHexWordCounterMcpplus.ReadOnly = False
 			txtHexWordCounterMcpplus.BackColor = System.Drawing.Color.White
-			UpdateResultCounterMcpplus(txtDecWordCounterMcpplus.Text)
+			UpdateResultCounterMcpplus(Val(txtDecWordCounterMcpplus.Text))
 		Else
 			txtInputMcpplus.ReadOnly = False
 			txtInputMcpplus.BackColor = System.Drawing.Color.White
@@ -72,7 +72,7 @@ Partial Public Class frmWordFinder
 			txtDecWordInputMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtHexWordInputMcpplus.ReadOnly = True
 			txtHexWordInputMcpplus.BackColor = System.Drawing.Color.Cyan
-			UpdateResultInputMcpplus(txtInputMcpplus.Text)
+			UpdateResultInputMcpplus(Val(txtInputMcpplus.Text))
 			txtAnalogInputMcpplus.ReadOnly = False
 			txtAnalogInputMcpplus.BackColor = System.Drawing.Color.White
 			txtChannelAnalogInputMcpplus.ReadOnly = False
@@ -81,7 +81,7 @@ Partial Public Class frmWordFinder
 			txtDecWordAnalogInputMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtHexWordAnalogInputMcpplus.ReadOnly = True
 			txtHexWordAnalogInputMcpplus.BackColor = System.Drawing.Color.Cyan
-			UpdateResultAnalogInputMcpplus(txtAnalogInputMcpplus.Text, txtChannelAnalogInputMcpplus.Text)
+			UpdateResultAnalogInputMcpplus(Val(txtAnalogInputMcpplus.Text), Val(txtChannelAnalogInputMcpplus.Text))
 			txtCounterInputMcpplus.ReadOnly = False
 			txtCounterInputMcpplus.BackColor = System.Drawing.Color.White
 			txtChannelCounterInputMcpplus.ReadOnly = False
@@ -90,14 +90,14 @@ Partial Public Class frmWordFinder
 			txtDecWordCounterInputMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtHexWordCounterInputMcpplus.ReadOnly = True
 			txtHexWordCounterInputMcpplus.BackColor = System.Drawing.Color.Cyan
-			UpdateResultCounterInputMcpplus(txtCounterInputMcpplus.Text, txtChannelCounterInputMcpplus.Text)
+			UpdateResultCounterInputMcpplus(Val(txtCounterInputMcpplus.Text), Val(txtChannelCounterInputMcpplus.Text))
 			txtOutputMcpplus.ReadOnly = False
 			txtOutputMcpplus.BackColor = System.Drawing.Color.White
 			txtDecWordOutputMcpplus.ReadOnly = True
 			txtDecWordOutputMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtHexWordOutputMcpplus.ReadOnly = True
 			txtHexWordOutputMcpplus.BackColor = System.Drawing.Color.Cyan
-			UpdateResultOutputMcpplus(txtOutputMcpplus.Text)
+			UpdateResultOutputMcpplus(Val(txtOutputMcpplus.Text))
 			txtVirtualMcpplus.ReadOnly = False
 			txtVirtualMcpplus.BackColor = System.Drawing.Color.White
 			txtDecWordVirtualMcpplus.ReadOnly = True
@@ -108,14 +108,14 @@ Partial Public Class frmWordFinder
 			txtBitVirtualMcpplus.BackColor = System.Drawing.Color.Yellow
 			' The roles are reversed here: the virtual number is the source, so the word and bit
 			' slots are passed as 0.
-			UpdateResultVirtualMcpplus(txtVirtualMcpplus.Text, 0, 0)
+			UpdateResultVirtualMcpplus(Val(txtVirtualMcpplus.Text), 0, 0)
 			txtCounterMcpplus.ReadOnly = False
 			txtCounterMcpplus.BackColor = System.Drawing.Color.White
 			txtDecWordCounterMcpplus.ReadOnly = True
 			txtDecWordCounterMcpplus.BackColor = System.Drawing.Color.Yellow
 			txtHexWordCounterMcpplus.ReadOnly = True
 			txtHexWordCounterMcpplus.BackColor = System.Drawing.Color.Cyan
-			UpdateResultCounterMcpplus(txtCounterMcpplus.Text)
+			UpdateResultCounterMcpplus(Val(txtCounterMcpplus.Text))
 		End If
 	End Sub
 	''' <summary>
@@ -130,14 +130,14 @@ Partial Public Class frmWordFinder
 			txtDecWordInputDfcp.BackColor = System.Drawing.Color.White
 			txtHexWordInputDfcp.ReadOnly = False
 			txtHexWordInputDfcp.BackColor = System.Drawing.Color.White
-			UpdateResultInputDfcp(txtDecWordInputDfcp.Text)
+			UpdateResultInputDfcp(Val(txtDecWordInputDfcp.Text))
 			txtOutputDfcp.ReadOnly = True
 			txtOutputDfcp.BackColor = System.Drawing.Color.Yellow
 			txtDecWordOutputDfcp.ReadOnly = False
 			txtDecWordOutputDfcp.BackColor = System.Drawing.Color.White
 			txtHexWordOutputDfcp.ReadOnly = False
 			txtHexWordOutputDfcp.BackColor = System.Drawing.Color.White
-			UpdateResultOutputDfcp(txtDecWordOutputDfcp.Text)
+			UpdateResultOutputDfcp(Val(txtDecWordOutputDfcp.Text))
 			txtVirtualDfcp.ReadOnly = True
 			txtVirtualDfcp.BackColor = System.Drawing.Color.Yellow
 			txtDecWordVirtualDfcp.ReadOnly = False
@@ -146,21 +146,21 @@ Partial Public Class frmWordFinder
 			txtHexWordVirtualDfcp.BackColor = System.Drawing.Color.White
 			txtBitVirtualDfcp.ReadOnly = False
 			txtBitVirtualDfcp.BackColor = System.Drawing.Color.White
-			UpdateResultVirtualDfcp(0, txtDecWordVirtualDfcp.Text, txtBitVirtualDfcp.Text)
+			UpdateResultVirtualDfcp(0, Val(txtDecWordVirtualDfcp.Text), Val(txtBitVirtualDfcp.Text))
 			txtRegisterDfcp.ReadOnly = True
 			txtRegisterDfcp.BackColor = System.Drawing.Color.Yellow
 			txtDecWordRegisterDfcp.ReadOnly = False
 			txtDecWordRegisterDfcp.BackColor = System.Drawing.Color.White
 			txtHexWordRegisterDfcp.ReadOnly = False
 			txtHexWordRegisterDfcp.BackColor = System.Drawing.Color.White
-			UpdateResultRegisterDfcp(txtDecWordRegisterDfcp.Text)
+			UpdateResultRegisterDfcp(Val(txtDecWordRegisterDfcp.Text))
 			txtCounterDfcp.ReadOnly = True
 			txtCounterDfcp.BackColor = System.Drawing.Color.Yellow
 			txtDecWordCounterDfcp.ReadOnly = False
 			txtDecWordCounterDfcp.BackColor = System.Drawing.Color.White
 			txtHexWordCounterDfcp.ReadOnly = False
 			txtHexWordCounterDfcp.BackColor = System.Drawing.Color.White
-			UpdateResultCounterDfcp(txtDecWordCounterDfcp.Text)
+			UpdateResultCounterDfcp(Val(txtDecWordCounterDfcp.Text))
 		Else
 			txtInputDfcp.ReadOnly = False
 			txtInputDfcp.BackColor = System.Drawing.Color.White
@@ -168,14 +168,14 @@ Partial Public Class frmWordFinder
 			txtDecWordInputDfcp.BackColor = System.Drawing.Color.Yellow
 			txtHexWordInputDfcp.ReadOnly = True
 			txtHexWordInputDfcp.BackColor = System.Drawing.Color.Cyan
-			UpdateResultInputDfcp(txtInputDfcp.Text)
+			UpdateResultInputDfcp(Val(txtInputDfcp.Text))
 			txtOutputDfcp.ReadOnly = False
 			txtOutputDfcp.BackColor = System.Drawing.Color.White
 			txtDecWordOutputDfcp.ReadOnly = True
 			txtDecWordOutputDfcp.BackColor = System.Drawing.Color.Yellow
 			txtHexWordOutputDfcp.ReadOnly = True
 			txtHexWordOutputDfcp.BackColor = System.Drawing.Color.Cyan
-			UpdateResultOutputDfcp(txtOutputDfcp.Text)
+			UpdateResultOutputDfcp(Val(txtOutputDfcp.Text))
 			txtVirtualDfcp.ReadOnly = False
 			txtVirtualDfcp.BackColor = System.Drawing.Color.White
 			txtDecWordVirtualDfcp.ReadOnly = True
@@ -184,21 +184,21 @@ Partial Public Class frmWordFinder
 			txtHexWordVirtualDfcp.BackColor = System.Drawing.Color.Cyan
 			txtBitVirtualDfcp.ReadOnly = True
 			txtBitVirtualDfcp.BackColor = System.Drawing.Color.Yellow
-			UpdateResultVirtualDfcp(txtVirtualDfcp.Text, 0, 0)
+			UpdateResultVirtualDfcp(Val(txtVirtualDfcp.Text), 0, 0)
 			txtRegisterDfcp.ReadOnly = False
 			txtRegisterDfcp.BackColor = System.Drawing.Color.White
 			txtDecWordRegisterDfcp.ReadOnly = True
 			txtDecWordRegisterDfcp.BackColor = System.Drawing.Color.Yellow
 			txtHexWordRegisterDfcp.ReadOnly = True
 			txtHexWordRegisterDfcp.BackColor = System.Drawing.Color.Cyan
-			UpdateResultRegisterDfcp(txtRegisterDfcp.Text)
+			UpdateResultRegisterDfcp(Val(txtRegisterDfcp.Text))
 			txtCounterDfcp.ReadOnly = False
 			txtCounterDfcp.BackColor = System.Drawing.Color.White
 			txtDecWordCounterDfcp.ReadOnly = True
 			txtDecWordCounterDfcp.BackColor = System.Drawing.Color.Yellow
 			txtHexWordCounterDfcp.ReadOnly = True
 			txtHexWordCounterDfcp.BackColor = System.Drawing.Color.Cyan
-			UpdateResultCounterDfcp(txtCounterDfcp.Text)
+			UpdateResultCounterDfcp(Val(txtCounterDfcp.Text))
 		End If
 	End Sub
 	''' <summary>
@@ -212,14 +212,14 @@ Partial Public Class frmWordFinder
 			txtDecWordInputDfts.BackColor = System.Drawing.Color.White
 			txtHexWordInputDfts.ReadOnly = False
 			txtHexWordInputDfts.BackColor = System.Drawing.Color.White
-			UpdateResultInputDfts(txtDecWordInputDfts.Text)
+			UpdateResultInputDfts(Val(txtDecWordInputDfts.Text))
 			txtOutputDfts.ReadOnly = True
 			txtOutputDfts.BackColor = System.Drawing.Color.Yellow
 			txtDecWordOutputDfts.ReadOnly = False
 			txtDecWordOutputDfts.BackColor = System.Drawing.Color.White
 			txtHexWordOutputDfts.ReadOnly = False
 			txtHexWordOutputDfts.BackColor = System.Drawing.Color.White
-			UpdateResultOutputDfts(txtDecWordOutputDfts.Text)
+			UpdateResultOutputDfts(Val(txtDecWordOutputDfts.Text))
 		Else
 			txtInputDfts.ReadOnly = False
 			txtInputDfts.BackColor = System.Drawing.Color.White
@@ -227,14 +227,14 @@ Partial Public Class frmWordFinder
 			txtDecWordInputDfts.BackColor = System.Drawing.Color.Yellow
 			txtHexWordInputDfts.ReadOnly = True
 			txtHexWordInputDfts.BackColor = System.Drawing.Color.Cyan
-			UpdateResultInputDfts(txtInputDfts.Text)
+			UpdateResultInputDfts(Val(txtInputDfts.Text))
 			txtOutputDfts.ReadOnly = False
 			txtOutputDfts.BackColor = System.Drawing.Color.White
 			txtDecWordOutputDfts.ReadOnly = True
 			txtDecWordOutputDfts.BackColor = System.Drawing.Color.Yellow
 			txtHexWordOutputDfts.ReadOnly = True
 			txtHexWordOutputDfts.BackColor = System.Drawing.Color.Cyan
-			UpdateResultOutputDfts(txtOutputDfts.Text)
+			UpdateResultOutputDfts(Val(txtOutputDfts.Text))
 		End If
 	End Sub
 #End Region
@@ -254,7 +254,7 @@ Partial Public Class frmWordFinder
 	End Sub
 	Private Sub txtDecWordInputMcpxt_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordInputMcpxt.LostFocus
 		' Round-tripping through CInt drops leading zeros, so "007" is stored as "7".
-		txtDecWordInputMcpxt.Text = CStr(CInt(txtDecWordInputMcpxt.Text))
+		txtDecWordInputMcpxt.Text = CStr(CInt(Val(txtDecWordInputMcpxt.Text)))
 		' Pads the hex form to four digits. For example, 129 becomes "81" and is shown as "0081";
 		' 511 is shown as "01FF".
 		txtHexWordInputMcpxt.Text = VB.Right("0000" & Hex(txtDecWordInputMcpxt.Text), 4)
@@ -289,7 +289,7 @@ Partial Public Class frmWordFinder
 			If Val(txtDecWordInputMcpxt.Text) > 511 Then
 				txtDecWordInputMcpxt.Text = 511
 			End If
-			UpdateResultInputMcpxt(txtDecWordInputMcpxt.Text, 0)
+			UpdateResultInputMcpxt(Val(txtDecWordInputMcpxt.Text), 0)
 		End If
 	End Sub
 #End Region
@@ -308,7 +308,7 @@ Partial Public Class frmWordFinder
 			txtDecWordOutputMcpxt.Text = 513
 		End If
 		' The output hex field is refreshed only here, not on every keystroke.
-		txtHexWordOutputMcpxt.Text = VB.Right("0000" & Hex(txtDecWordOutputMcpxt.Text), 4)
+		txtHexWordOutputMcpxt.Text = VB.Right("0000" & Hex(Val(txtDecWordOutputMcpxt.Text)), 4)
 	End Sub
 	Private Sub txtDecWordOutputMcpxt_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordOutputMcpxt.MouseDown
 		txtDecWordOutputMcpxt.SelectAll()
@@ -331,7 +331,7 @@ Partial Public Class frmWordFinder
 			If Val(txtDecWordOutputMcpxt.Text) > 1023 Then
 				txtDecWordOutputMcpxt.Text = 1023
 			End If
-			UpdateResultOutputMcpxt(txtDecWordOutputMcpxt.Text, 0)
+			UpdateResultOutputMcpxt(Val(txtDecWordOutputMcpxt.Text), 0)
 		End If
 	End Sub
 #End Region
@@ -362,12 +362,12 @@ Partial Public Class frmWordFinder
 			txtDecWordVirtualMcpxt.Text = 1279
 		End If
 		' For example, 1279 is shown as "04FF".
-		txtHexWordVirtualMcpxt.Text = VB.Right("0000" & Hex(txtDecWordVirtualMcpxt.Text), 4)
+		txtHexWordVirtualMcpxt.Text = VB.Right("0000" & Hex(Val(txtDecWordVirtualMcpxt.Text)), 4)
 		' TextChanged can fire while the form is still being built. The result update waits until
 		' the window handle exists.
 		If Me.IsHandleCreated Then
 			If Not smnuFinderWord.Checked Then
-				UpdateResultVirtualMcpxt(0, txtDecWordVirtualMcpxt.Text, txtBitVirtualMcpxt.Text)
+				UpdateResultVirtualMcpxt(0, Val(txtDecWordVirtualMcpxt.Text), Val(txtBitVirtualMcpxt.Text))
 			End If
 		End If
 	End Sub
@@ -390,7 +390,7 @@ Partial Public Class frmWordFinder
 		End If
 		If Me.IsHandleCreated Then
 			If Not smnuFinderWord.Checked Then
-				UpdateResultVirtualMcpxt(0, txtDecWordVirtualMcpxt.Text, txtBitVirtualMcpxt.Text)
+				UpdateResultVirtualMcpxt(0, Val(txtDecWordVirtualMcpxt.Text), Val(txtBitVirtualMcpxt.Text))
 			End If
 		End If
 	End Sub
@@ -420,10 +420,10 @@ Partial Public Class frmWordFinder
 			txtDecWordRegisterMcpxt.Text = 3071
 		End If
 		' For example, 3071 is shown as "0BFF".
-		txtHexWordRegisterMcpxt.Text = VB.Right("0000" & Hex(txtDecWordRegisterMcpxt.Text), 4)
+		txtHexWordRegisterMcpxt.Text = VB.Right("0000" & Hex(Val(txtDecWordRegisterMcpxt.Text)), 4)
 		If Me.IsHandleCreated Then
 			If Not smnuFinderWord.Checked Then
-				UpdateResultRegisterMcpxt(txtDecWordRegisterMcpxt.Text)
+				UpdateResultRegisterMcpxt(Val(txtDecWordRegisterMcpxt.Text))
 			End If
 		End If
 	End Sub
@@ -453,10 +453,10 @@ Partial Public Class frmWordFinder
 			txtDecWordCounterMcpxt.Text = 4095
 		End If
 		' For example, 4095 is shown as "0FFF".
-		txtHexWordCounterMcpxt.Text = VB.Right("0000" & Hex(txtDecWordCounterMcpxt.Text), 4)
+		txtHexWordCounterMcpxt.Text = VB.Right("0000" & Hex(Val(txtDecWordCounterMcpxt.Text)), 4)
 		If Me.IsHandleCreated Then
 			If Not smnuFinderWord.Checked Then
-				UpdateResultCounterMcpxt(txtDecWordCounterMcpxt.Text)
+				UpdateResultCounterMcpxt(Val(txtDecWordCounterMcpxt.Text))
 			End If
 		End If
 	End Sub

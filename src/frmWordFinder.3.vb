@@ -112,9 +112,9 @@ Partial Public Class frmWordFinder
 			If Val("&H" & txtHexWordVirtualMcpxt.Text & "&") > 1279 Then
 				txtHexWordVirtualMcpxt.Text = "04FF"
 			End If
-			' The bit box is also read as hex, and this handler always passes 0 as the first
+			' The bit box is read as decimal, and this handler always passes 0 as the first
 			' argument.
-			Call UpdateResultVirtualMcpxt(0, Val("&H" & txtHexWordVirtualMcpxt.Text & "&"), Val("&H" & txtBitVirtualMcpxt.Text & "&"))
+			Call UpdateResultVirtualMcpxt(0, Val("&H" & txtHexWordVirtualMcpxt.Text & "&"), Val(txtBitVirtualMcpxt.Text))
 		End If
 	End Sub
 	
@@ -198,7 +198,7 @@ Partial Public Class frmWordFinder
 		' stands only until focus moves.
 		If Val(txtDecWordInputMcpplus.Text) < 2 Then txtDecWordInputMcpplus.Text = 2
 		' CInt rewrites the text in plain form, so "007" becomes "7" before it is mirrored to hex.
-		txtDecWordInputMcpplus.Text = CInt(txtDecWordInputMcpplus.Text)
+		txtDecWordInputMcpplus.Text = CInt(Val(txtDecWordInputMcpplus.Text))
 		' Hex is padded to four digits, so 100 gives 0064. Every range on this form stays below
 		' 10000 hex, so Right never cuts a digit. Writing the hex box runs its TextChanged, which
 		' refreshes the result again.
@@ -215,7 +215,7 @@ Partial Public Class frmWordFinder
 			' empty.
 			If Val(txtDecWordInputMcpplus.Text) < 1 Then txtDecWordInputMcpplus.Text = 1
 			If Val(txtDecWordInputMcpplus.Text) > 128 Then txtDecWordInputMcpplus.Text = 128
-			Call UpdateResultInputMcpplus(CInt(txtDecWordInputMcpplus.Text))
+			Call UpdateResultInputMcpplus(CInt(Val(txtDecWordInputMcpplus.Text)))
 		End If
 	End Sub
 	
@@ -237,8 +237,8 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordAnalogInputMcpplus.Text) < 6153 Then txtDecWordAnalogInputMcpplus.Text = 6153
 		' Analog words must be odd once focus leaves; an even value moves up one, e.g. 6200
 		' becomes 6201. The ceiling 7167 is odd, so this step cannot push past it.
-		If Val(txtDecWordAnalogInputMcpplus.Text) Mod 2 = 0 Then txtDecWordAnalogInputMcpplus.Text = CInt(txtDecWordAnalogInputMcpplus.Text) + 1
-		txtDecWordAnalogInputMcpplus.Text = CInt(txtDecWordAnalogInputMcpplus.Text)
+		If Val(txtDecWordAnalogInputMcpplus.Text) Mod 2 = 0 Then txtDecWordAnalogInputMcpplus.Text = CInt(Val(txtDecWordAnalogInputMcpplus.Text)) + 1
+		txtDecWordAnalogInputMcpplus.Text = CInt(Val(txtDecWordAnalogInputMcpplus.Text))
 		
 		txtHexWordAnalogInputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordAnalogInputMcpplus.Text), 4)
 		
@@ -252,7 +252,7 @@ Partial Public Class frmWordFinder
 		If Not smnuFinderWord.Checked Then
 			If Val(txtDecWordAnalogInputMcpplus.Text) < 1 Then txtDecWordAnalogInputMcpplus.Text = 1
 			If Val(txtDecWordAnalogInputMcpplus.Text) > 7167 Then txtDecWordAnalogInputMcpplus.Text = 7167
-			Call UpdateResultAnalogInputMcpplus(CInt(txtDecWordAnalogInputMcpplus.Text), 0)
+			Call UpdateResultAnalogInputMcpplus(CInt(Val(txtDecWordAnalogInputMcpplus.Text)), 0)
 		End If
 	End Sub
 	
@@ -271,8 +271,8 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordCounterInputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordCounterInputMcpplus.LostFocus
 		' Same rule as analog inputs with 5129 to 6143 (1409 to 17FF hex); e.g. 5200 becomes 5201.
 		If Val(txtDecWordCounterInputMcpplus.Text) < 5129 Then txtDecWordCounterInputMcpplus.Text = 5129
-		If Val(txtDecWordCounterInputMcpplus.Text) Mod 2 = 0 Then txtDecWordCounterInputMcpplus.Text = CInt(txtDecWordCounterInputMcpplus.Text) + 1
-		txtDecWordCounterInputMcpplus.Text = CInt(txtDecWordCounterInputMcpplus.Text)
+		If Val(txtDecWordCounterInputMcpplus.Text) Mod 2 = 0 Then txtDecWordCounterInputMcpplus.Text = CInt(Val(txtDecWordCounterInputMcpplus.Text)) + 1
+		txtDecWordCounterInputMcpplus.Text = CInt(Val(txtDecWordCounterInputMcpplus.Text))
 		
 		txtHexWordCounterInputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordCounterInputMcpplus.Text), 4)
 	End Sub
@@ -285,7 +285,7 @@ Partial Public Class frmWordFinder
 		If Not smnuFinderWord.Checked Then
 			If Val(txtDecWordCounterInputMcpplus.Text) < 1 Then txtDecWordCounterInputMcpplus.Text = 1
 			If Val(txtDecWordCounterInputMcpplus.Text) > 6143 Then txtDecWordCounterInputMcpplus.Text = 6143
-			Call UpdateResultCounterInputMcpplus(CInt(txtDecWordCounterInputMcpplus.Text), 0)
+			Call UpdateResultCounterInputMcpplus(CInt(Val(txtDecWordCounterInputMcpplus.Text)), 0)
 		End If
 	End Sub
 	
@@ -305,7 +305,7 @@ Partial Public Class frmWordFinder
 		' Typing allows 1 to 256; on leave the floor is 130 (0082).
 		If Val(txtDecWordOutputMcpplus.Text) < 130 Then txtDecWordOutputMcpplus.Text = 130
 		
-		txtHexWordOutputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordOutputMcpplus.Text), 4)
+		txtHexWordOutputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordOutputMcpplus.Text)), 4)
 	End Sub
 	
 	Private Sub txtDecWordOutputMcpplus_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordOutputMcpplus.MouseDown
@@ -316,7 +316,7 @@ Partial Public Class frmWordFinder
 		If Not smnuFinderWord.Checked Then
 			If Val(txtDecWordOutputMcpplus.Text) < 1 Then txtDecWordOutputMcpplus.Text = 1
 			If Val(txtDecWordOutputMcpplus.Text) > 256 Then txtDecWordOutputMcpplus.Text = 256
-			Call UpdateResultOutputMcpplus(CInt(txtDecWordOutputMcpplus.Text))
+			Call UpdateResultOutputMcpplus(CInt(Val(txtDecWordOutputMcpplus.Text)))
 		End If
 	End Sub
 	
@@ -348,13 +348,13 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordVirtualMcpplus.Text) < 1 Then txtDecWordVirtualMcpplus.Text = 1
 		If Val(txtDecWordVirtualMcpplus.Text) > 638 Then txtDecWordVirtualMcpplus.Text = 638
 		
-		txtHexWordVirtualMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordVirtualMcpplus.Text), 4)
+		txtHexWordVirtualMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordVirtualMcpplus.Text)), 4)
 		
 		' TextChanged can fire while the controls are still being set up, before the form has a
 		' window handle; the refresh waits until the handle exists.
 		If Me.IsHandleCreated Then
 			If Not smnuFinderWord.Checked Then
-				Call UpdateResultVirtualMcpplus(0, txtDecWordVirtualMcpplus.Text, txtBitVirtualMcpplus.Text)
+				Call UpdateResultVirtualMcpplus(0, Val(txtDecWordVirtualMcpplus.Text), Val(txtBitVirtualMcpplus.Text))
 			End If
 		End If
 	End Sub
@@ -386,7 +386,7 @@ Partial Public Class frmWordFinder
 			If Not smnuFinderWord.Checked Then
 				' Word and bit are passed as text and converted implicitly under Option Strict
 				' Off.
-				Call UpdateResultVirtualMcpplus(0, txtDecWordVirtualMcpplus.Text, txtBitVirtualMcpplus.Text)
+				Call UpdateResultVirtualMcpplus(0, Val(txtDecWordVirtualMcpplus.Text), Val(txtBitVirtualMcpplus.Text))
 			End If
 		End If
 	End Sub
@@ -418,11 +418,11 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordCounterMcpplus.Text) < 1 Then txtDecWordCounterMcpplus.Text = 1
 		If Val(txtDecWordCounterMcpplus.Text) > 1792 Then txtDecWordCounterMcpplus.Text = 1792
 		
-		txtHexWordCounterMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordCounterMcpplus.Text), 4)
+		txtHexWordCounterMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordCounterMcpplus.Text)), 4)
 		
 		If Me.IsHandleCreated Then
 			If Not smnuFinderWord.Checked Then
-				Call UpdateResultCounterMcpplus(txtDecWordCounterMcpplus.Text)
+				Call UpdateResultCounterMcpplus(Val(txtDecWordCounterMcpplus.Text))
 			End If
 		End If
 	End Sub

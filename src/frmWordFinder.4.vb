@@ -128,7 +128,7 @@ Partial Public Class frmWordFinder
     Private Sub txtDecWordInputDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordInputDfcp.LostFocus
 
         ' word input Dfcp
-        txtDecWordInputDfcp.Text = "" & CInt(txtDecWordInputDfcp.Text)
+        txtDecWordInputDfcp.Text = "" & CInt(Val(txtDecWordInputDfcp.Text))
 
         '-------------------------------------------------------------------------
         ' convert hex
@@ -153,7 +153,7 @@ Partial Public Class frmWordFinder
         If Val(txtDecWordInputDfcp.Text) > 255 Then txtDecWordInputDfcp.Text = "255"
         '------------------------------------------
         ' update result  
-        Call UpdateResultInputDfcp(CInt(txtDecWordInputDfcp.Text))
+        Call UpdateResultInputDfcp(CInt(Val(txtDecWordInputDfcp.Text)))
         '------------------------------------------
     End Sub
     '----
@@ -177,7 +177,7 @@ Partial Public Class frmWordFinder
         If Val(txtDecWordOutputDfcp.Text) < 513 Then txtDecWordOutputDfcp.Text = "513"
         '-------------------------------------------------------------------------
         ' convert hex
-        txtHexWordOutputDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordOutputDfcp.Text), 4)
+        txtHexWordOutputDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordOutputDfcp.Text)), 4)
         '-------------------------------------------------------------------------
     End Sub
     Private Sub txtDecWordOutputDfcp_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordOutputDfcp.MouseDown
@@ -195,7 +195,7 @@ Partial Public Class frmWordFinder
         '------------------------------------------
         If Val(txtDecWordOutputDfcp.Text) > 767 Then txtDecWordOutputDfcp.Text = "767"
         '------------------------------------------
-        Call UpdateResultOutputDfcp(CInt(txtDecWordOutputDfcp.Text))
+        Call UpdateResultOutputDfcp(CInt(Val(txtDecWordOutputDfcp.Text)))
         '------------------------------------------
     End Sub
     '----
@@ -231,13 +231,13 @@ Partial Public Class frmWordFinder
         If Val(txtDecWordVirtualDfcp.Text) < 1 Then txtDecWordVirtualDfcp.Text = "1"
         If Val(txtDecWordVirtualDfcp.Text) > 1279 Then txtDecWordVirtualDfcp.Text = "1279"
         '------------------------------------------
-        txtHexWordVirtualDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordVirtualDfcp.Text), 4)
+        txtHexWordVirtualDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordVirtualDfcp.Text)), 4)
         '------------------------------------------
         If Me.IsHandleCreated = True Then
             ' Reached only once the form's window handle exists. Text set before that, such as
             ' during construction, is clamped and mirrored without refreshing the result.
             If smnuFinderWord.Checked = True Then Exit Sub
-            UpdateResultVirtualDfcp(0, CInt(txtDecWordVirtualDfcp.Text), CInt(txtBitVirtualDfcp.Text))
+            UpdateResultVirtualDfcp(0, CInt(Val(txtDecWordVirtualDfcp.Text)), CInt(Val(txtBitVirtualDfcp.Text)))
         End If
     End Sub
 #End Region
@@ -270,7 +270,7 @@ Partial Public Class frmWordFinder
             ' Same handle and menu guards as the word box, so either box refreshes the same
             ' virtual result.
             If smnuFinderWord.Checked = True Then Exit Sub
-            UpdateResultVirtualDfcp(0, CInt(txtDecWordVirtualDfcp.Text), CInt(txtBitVirtualDfcp.Text))
+            UpdateResultVirtualDfcp(0, CInt(Val(txtDecWordVirtualDfcp.Text)), CInt(Val(txtBitVirtualDfcp.Text)))
         End If
     End Sub
 #End Region
@@ -305,11 +305,11 @@ Partial Public Class frmWordFinder
         If Val(txtDecWordRegisterDfcp.Text) < 1 Then txtDecWordRegisterDfcp.Text = "1"
         If Val(txtDecWordRegisterDfcp.Text) > 3071 Then txtDecWordRegisterDfcp.Text = "3071"
         '------------------------------------------
-        txtHexWordRegisterDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordRegisterDfcp.Text), 4)
+        txtHexWordRegisterDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordRegisterDfcp.Text)), 4)
         '------------------------------------------
         If Me.IsHandleCreated = True Then
             If smnuFinderWord.Checked = True Then Exit Sub
-            UpdateResultRegisterDfcp(CInt(txtDecWordRegisterDfcp.Text))
+            UpdateResultRegisterDfcp(CInt(Val(txtDecWordRegisterDfcp.Text)))
         End If
     End Sub
 #End Region
@@ -343,11 +343,11 @@ Partial Public Class frmWordFinder
         If Val(txtDecWordCounterDfcp.Text) < 1 Then txtDecWordCounterDfcp.Text = "1"
         If Val(txtDecWordCounterDfcp.Text) > 4095 Then txtDecWordCounterDfcp.Text = "4095"
         '------------------------------------------
-        txtHexWordCounterDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordCounterDfcp.Text), 4)
+        txtHexWordCounterDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordCounterDfcp.Text)), 4)
         '------------------------------------------
         If Me.IsHandleCreated = True Then
             If smnuFinderWord.Checked = True Then Exit Sub
-            UpdateResultCounterDfcp(CInt(txtDecWordCounterDfcp.Text))
+            UpdateResultCounterDfcp(CInt(Val(txtDecWordCounterDfcp.Text)))
         End If
     End Sub
 #End Region
@@ -469,7 +469,7 @@ Partial Public Class frmWordFinder
         ' words resultat Dfcp
         If Val("&H" & txtHexWordVirtualDfcp.Text & "&") > &H4FF Then txtHexWordVirtualDfcp.Text = "04FF"
         '------------------------------------------
-        Call UpdateResultVirtualDfcp(0, CInt(Val("&H" & txtHexWordVirtualDfcp.Text & "&")), CInt(Val("&H" & txtBitVirtualDfcp.Text & "&")))
+        Call UpdateResultVirtualDfcp(0, CInt(Val("&H" & txtHexWordVirtualDfcp.Text & "&")), CInt(Val(txtBitVirtualDfcp.Text)))
         '------------------------------------------
     End Sub
 #End Region
@@ -570,7 +570,7 @@ Partial Public Class frmWordFinder
         If Val(txtDecWordInputDfts.Text) < 2 Then txtDecWordInputDfts.Text = "2"
 
         ' word input Dfts
-        txtDecWordInputDfts.Text = "" & CInt(txtDecWordInputDfts.Text)
+        txtDecWordInputDfts.Text = "" & CInt(Val(txtDecWordInputDfts.Text))
 
         '-------------------------------------------------------------------------
         ' convert hex
@@ -594,7 +594,7 @@ Partial Public Class frmWordFinder
         If Val(txtDecWordInputDfts.Text) > 256 Then txtDecWordInputDfts.Text = "256"
         '------------------------------------------
         ' update result  
-        Call UpdateResultInputDfts(CInt(txtDecWordInputDfts.Text))
+        Call UpdateResultInputDfts(CInt(Val(txtDecWordInputDfts.Text)))
         '------------------------------------------
     End Sub
     '----
@@ -616,7 +616,7 @@ Partial Public Class frmWordFinder
         If Val(txtDecWordOutputDfts.Text) < 258 Then txtDecWordOutputDfts.Text = "258"
         '-------------------------------------------------------------------------
         ' convert hex
-        txtHexWordOutputDfts.Text = Microsoft.VisualBasic.Right("0000" & Hex(txtDecWordOutputDfts.Text), 4)
+        txtHexWordOutputDfts.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordOutputDfts.Text)), 4)
         '-------------------------------------------------------------------------
     End Sub
     Private Sub txtDecWordOutputDfts_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordOutputDfts.MouseDown
@@ -634,7 +634,7 @@ Partial Public Class frmWordFinder
         '------------------------------------------
         If Val(txtDecWordOutputDfts.Text) > 512 Then txtDecWordOutputDfts.Text = "512"
         '------------------------------------------
-        Call UpdateResultOutputDfts(CInt(txtDecWordOutputDfts.Text))
+        Call UpdateResultOutputDfts(CInt(Val(txtDecWordOutputDfts.Text)))
         '------------------------------------------
     End Sub
 

@@ -33,43 +33,43 @@ Partial Public Class frmWordFinder
                 ' The menu check sits inside each case so that the DFCK2 and DFCL tabs refresh
                 ' whatever the state of smnuFinderWord.
                 If Not smnuFinderWord.Checked Then Exit Sub
-                Call UpdateResultInputMcpxt(txtInputMcpxt.Text, txtChannelInputMcpxt.Text)
-                Call UpdateResultOutputMcpxt(txtOutputMcpxt.Text, txtChannelOutputMcpxt.Text)
-                Call UpdateResultVirtualMcpxt(txtVirtualMcpxt.Text, 0, 0)
-                Call UpdateResultRegisterMcpxt(txtRegisterMcpxt.Text)
-                Call UpdateResultCounterMcpxt(txtCounterMcpxt.Text)
+                Call UpdateResultInputMcpxt(Val(txtInputMcpxt.Text), Val(txtChannelInputMcpxt.Text))
+                Call UpdateResultOutputMcpxt(Val(txtOutputMcpxt.Text), Val(txtChannelOutputMcpxt.Text))
+                Call UpdateResultVirtualMcpxt(Val(txtVirtualMcpxt.Text), 0, 0)
+                Call UpdateResultRegisterMcpxt(Val(txtRegisterMcpxt.Text))
+                Call UpdateResultCounterMcpxt(Val(txtCounterMcpxt.Text))
 
             Case tpgMcpplus.Name
                 If Not smnuFinderWord.Checked Then Exit Sub
-                Call UpdateResultInputMcpplus(txtInputMcpplus.Text)
-                Call UpdateResultAnalogInputMcpplus(txtAnalogInputMcpplus.Text, txtChannelAnalogInputMcpplus.Text)
-                Call UpdateResultCounterInputMcpplus(txtCounterInputMcpplus.Text, txtChannelCounterInputMcpplus.Text)
-                Call UpdateResultOutputMcpplus(txtOutputMcpplus.Text)
-                Call UpdateResultVirtualMcpplus(txtVirtualMcpplus.Text, 0, 0)
-                Call UpdateResultCounterMcpplus(txtCounterMcpplus.Text)
+                Call UpdateResultInputMcpplus(Val(txtInputMcpplus.Text))
+                Call UpdateResultAnalogInputMcpplus(Val(txtAnalogInputMcpplus.Text), Val(txtChannelAnalogInputMcpplus.Text))
+                Call UpdateResultCounterInputMcpplus(Val(txtCounterInputMcpplus.Text), Val(txtChannelCounterInputMcpplus.Text))
+                Call UpdateResultOutputMcpplus(Val(txtOutputMcpplus.Text))
+                Call UpdateResultVirtualMcpplus(Val(txtVirtualMcpplus.Text), 0, 0)
+                Call UpdateResultCounterMcpplus(Val(txtCounterMcpplus.Text))
 
             Case tpgDfcp.Name
                 If Not smnuFinderWord.Checked Then Exit Sub
-                Call UpdateResultInputDfcp(txtInputDfcp.Text)
-                Call UpdateResultOutputDfcp(txtOutputDfcp.Text)
-                Call UpdateResultVirtualDfcp(txtVirtualDfcp.Text, 0, 0)
-                Call UpdateResultRegisterDfcp(txtRegisterDfcp.Text)
-                Call UpdateResultCounterDfcp(txtCounterDfcp.Text)
+                Call UpdateResultInputDfcp(Val(txtInputDfcp.Text))
+                Call UpdateResultOutputDfcp(Val(txtOutputDfcp.Text))
+                Call UpdateResultVirtualDfcp(Val(txtVirtualDfcp.Text), 0, 0)
+                Call UpdateResultRegisterDfcp(Val(txtRegisterDfcp.Text))
+                Call UpdateResultCounterDfcp(Val(txtCounterDfcp.Text))
 
             Case tpgDfts.Name
                 If Not smnuFinderWord.Checked Then Exit Sub
-                Call UpdateResultInputDfts(txtInputDfts.Text)
-                Call UpdateResultOutputDfts(txtOutputDfts.Text)
+                Call UpdateResultInputDfts(Val(txtInputDfts.Text))
+                Call UpdateResultOutputDfts(Val(txtOutputDfts.Text))
 
             Case tpgDfcpDfck2.Name
                 ' optDecDfck2 is set before the update so the refresh runs with that option
                 ' already chosen. The DFCL branch below keeps the same order.
                 optDecDfck2.Checked = True
-                Call UpdateResultInputDfck2(txtIdDfck2.Text, txtZoneDfck2.Text)
+                Call UpdateResultInputDfck2(Val(txtIdDfck2.Text), Val(txtZoneDfck2.Text))
 
             Case tpgDfcpDfcl.Name
                 optDecDfcl.Checked = True
-                Call UpdateResultInputDfcl(txtIdDfcl.Text, txtZoneDfcl.Text, txtPointDfcl.Text)
+                Call UpdateResultInputDfcl(Val(txtIdDfcl.Text), Val(txtZoneDfcl.Text), Val(txtPointDfcl.Text))
         End Select
     End Sub
 
@@ -91,7 +91,7 @@ Partial Public Class frmWordFinder
         ' This rewrites the text as a plain integer, e.g. "0045" becomes "45", which raises
         ' TextChanged once more with the same value. Only the MCP-xt input and output boxes have
         ' this handler.
-        txtInputMcpxt.Text = CInt(Me.txtInputMcpxt.Text)
+        txtInputMcpxt.Text = CInt(Val(Me.txtInputMcpxt.Text))
     End Sub
     Private Sub txtInputMcpxt_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
     Handles txtInputMcpxt.MouseDown
@@ -117,7 +117,7 @@ Partial Public Class frmWordFinder
         If Me.IsHandleCreated Then
             ' After a clamp, the nested TextChanged has already run this update, so it runs a
             ' second time with the same text.
-            Call UpdateResultInputMcpxt(txtInputMcpxt.Text, txtChannelInputMcpxt.Text)
+            Call UpdateResultInputMcpxt(Val(txtInputMcpxt.Text), Val(txtChannelInputMcpxt.Text))
         End If
     End Sub
 
@@ -145,7 +145,7 @@ Partial Public Class frmWordFinder
         If Me.IsHandleCreated Then
             ' This passes both boxes' current text, so the result always reflects the latest card
             ' and channel pair.
-            Call UpdateResultInputMcpxt(txtInputMcpxt.Text, txtChannelInputMcpxt.Text)
+            Call UpdateResultInputMcpxt(Val(txtInputMcpxt.Text), Val(txtChannelInputMcpxt.Text))
         End If
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class frmWordFinder
     Private Sub txtOutputMcpxt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtOutputMcpxt.LostFocus
         ' This normalises the text the same way as the input box, e.g. "007" becomes "7".
-        txtOutputMcpxt.Text = CInt(Me.txtOutputMcpxt.Text)
+        txtOutputMcpxt.Text = CInt(Val(Me.txtOutputMcpxt.Text))
     End Sub
     Private Sub txtOutputMcpxt_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
     Handles txtOutputMcpxt.MouseDown
@@ -175,7 +175,7 @@ Partial Public Class frmWordFinder
         Then txtOutputMcpxt.Text = 127
 
         If Me.IsHandleCreated Then
-            Call UpdateResultOutputMcpxt(txtOutputMcpxt.Text, txtChannelOutputMcpxt.Text)
+            Call UpdateResultOutputMcpxt(Val(txtOutputMcpxt.Text), Val(txtChannelOutputMcpxt.Text))
         End If
     End Sub
 
@@ -199,7 +199,7 @@ Partial Public Class frmWordFinder
         If Val(txtChannelOutputMcpxt.Text) > 4 Then txtChannelOutputMcpxt.Text = 4
 
         If Me.IsHandleCreated Then
-            Call UpdateResultOutputMcpxt(txtOutputMcpxt.Text, txtChannelOutputMcpxt.Text)
+            Call UpdateResultOutputMcpxt(Val(txtOutputMcpxt.Text), Val(txtChannelOutputMcpxt.Text))
         End If
     End Sub
 
@@ -226,7 +226,7 @@ Partial Public Class frmWordFinder
         If Me.IsHandleCreated Then
             ' Every caller, including the tab click handler, passes 0 for the two trailing
             ' arguments.
-            Call UpdateResultVirtualMcpxt(txtVirtualMcpxt.Text, 0, 0)
+            Call UpdateResultVirtualMcpxt(Val(txtVirtualMcpxt.Text), 0, 0)
         End If
     End Sub
 
@@ -254,7 +254,7 @@ Partial Public Class frmWordFinder
         If Val(txtRegisterMcpxt.Text) > 1023 Then txtRegisterMcpxt.Text = 1023
 
         If Me.IsHandleCreated Then
-            Call UpdateResultRegisterMcpxt(txtRegisterMcpxt.Text)
+            Call UpdateResultRegisterMcpxt(Val(txtRegisterMcpxt.Text))
         End If
     End Sub
 
@@ -279,7 +279,7 @@ Partial Public Class frmWordFinder
         If Val(txtCounterMcpxt.Text) > 1023 Then txtCounterMcpxt.Text = 1023
 
         If Me.IsHandleCreated Then
-            Call UpdateResultCounterMcpxt(txtCounterMcpxt.Text)
+            Call UpdateResultCounterMcpxt(Val(txtCounterMcpxt.Text))
         End If
     End Sub
 
@@ -308,7 +308,7 @@ Partial Public Class frmWordFinder
         Then txtInputMcpplus.Text = 127
 
         If Me.IsHandleCreated Then
-            Call UpdateResultInputMcpplus(txtInputMcpplus.Text)
+            Call UpdateResultInputMcpplus(Val(txtInputMcpplus.Text))
         End If
     End Sub
 
@@ -335,7 +335,7 @@ Partial Public Class frmWordFinder
         Then txtAnalogInputMcpplus.Text = 127
 
         If Me.IsHandleCreated Then
-            Call UpdateResultAnalogInputMcpplus(txtAnalogInputMcpplus.Text, txtChannelAnalogInputMcpplus.Text)
+            Call UpdateResultAnalogInputMcpplus(Val(txtAnalogInputMcpplus.Text), Val(txtChannelAnalogInputMcpplus.Text))
         End If
     End Sub
 
@@ -359,7 +359,7 @@ Partial Public Class frmWordFinder
         If Val(txtChannelAnalogInputMcpplus.Text) > 4 Then txtChannelAnalogInputMcpplus.Text = 4
 
         If Me.IsHandleCreated Then
-            Call UpdateResultAnalogInputMcpplus(txtAnalogInputMcpplus.Text, txtChannelAnalogInputMcpplus.Text)
+            Call UpdateResultAnalogInputMcpplus(Val(txtAnalogInputMcpplus.Text), Val(txtChannelAnalogInputMcpplus.Text))
         End If
     End Sub
 
@@ -386,7 +386,7 @@ Partial Public Class frmWordFinder
         If Me.IsHandleCreated Then
             ' The card and channel boxes of counter inputs are read together, so a change in
             ' either one recomputes the pair.
-            Call UpdateResultCounterInputMcpplus(txtCounterInputMcpplus.Text, txtChannelCounterInputMcpplus.Text)
+            Call UpdateResultCounterInputMcpplus(Val(txtCounterInputMcpplus.Text), Val(txtChannelCounterInputMcpplus.Text))
         End If
     End Sub
 
@@ -411,7 +411,7 @@ Partial Public Class frmWordFinder
         If Val(txtChannelCounterInputMcpplus.Text) > 4 Then txtChannelCounterInputMcpplus.Text = 4
 
         If Me.IsHandleCreated Then
-            Call UpdateResultCounterInputMcpplus(txtCounterInputMcpplus.Text, txtChannelCounterInputMcpplus.Text)
+            Call UpdateResultCounterInputMcpplus(Val(txtCounterInputMcpplus.Text), Val(txtChannelCounterInputMcpplus.Text))
         End If
     End Sub
 
@@ -437,7 +437,7 @@ Partial Public Class frmWordFinder
         Then txtOutputMcpplus.Text = 127
 
         If Me.IsHandleCreated Then
-            Call UpdateResultOutputMcpplus(txtOutputMcpplus.Text)
+            Call UpdateResultOutputMcpplus(Val(txtOutputMcpplus.Text))
         End If
     End Sub
 

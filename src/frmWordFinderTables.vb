@@ -17,7 +17,7 @@ Partial Public Class frmWordFinder
         If Val(txtVirtualMcpplus.Text) > 1000 Then txtVirtualMcpplus.Text = 1000
         ' IsHandleCreated is false while the designer code sets the initial Text, so no result is
         ' computed before the form exists.
-        If Me.IsHandleCreated Then UpdateResultVirtualMcpplus(CInt(txtVirtualMcpplus.Text), 0, 0)
+        If Me.IsHandleCreated Then UpdateResultVirtualMcpplus(CInt(Val(txtVirtualMcpplus.Text)), 0, 0)
     End Sub
 
     Private Sub txtCounterMcpplus_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCounterMcpplus.Enter
@@ -51,7 +51,7 @@ Partial Public Class frmWordFinder
             If Val(txtCounterMcpplus.Text) <= 0 Then txtCounterMcpplus.Text = 0
             If Val(txtCounterMcpplus.Text) > 510 Then txtCounterMcpplus.Text = 510
         End If
-        If Me.IsHandleCreated Then UpdateResultCounterMcpplus(CInt(txtCounterMcpplus.Text))
+        If Me.IsHandleCreated Then UpdateResultCounterMcpplus(CInt(Val(txtCounterMcpplus.Text)))
     End Sub
 
     Private Sub chkCounterMcpplus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCounterMcpplus.Click
@@ -79,7 +79,7 @@ Partial Public Class frmWordFinder
                 If Val(txtCounterMcpplus.Text) < 0 Then txtCounterMcpplus.Text = 0
                 If Val(txtCounterMcpplus.Text) > 510 Then txtCounterMcpplus.Text = 510
             End If
-            UpdateResultCounterMcpplus(CInt(txtCounterMcpplus.Text))
+            UpdateResultCounterMcpplus(CInt(Val(txtCounterMcpplus.Text)))
         End If
     End Sub
 
@@ -103,7 +103,7 @@ Partial Public Class frmWordFinder
         ' inputs.
         If Val(txtInputDfcp.Text) < 1 Then txtInputDfcp.Text = 1
         If Val(txtInputDfcp.Text) > 255 Then txtInputDfcp.Text = 255
-        If Me.IsHandleCreated Then UpdateResultInputDfcp(CInt(txtInputDfcp.Text))
+        If Me.IsHandleCreated Then UpdateResultInputDfcp(CInt(Val(txtInputDfcp.Text)))
     End Sub
 
     Private Sub txtOutputDfcp_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOutputDfcp.Enter
@@ -124,7 +124,7 @@ Partial Public Class frmWordFinder
 
         If Val(txtOutputDfcp.Text) < 1 Then txtOutputDfcp.Text = 1
         If Val(txtOutputDfcp.Text) > 255 Then txtOutputDfcp.Text = 255
-        If Me.IsHandleCreated Then UpdateResultOutputDfcp(CInt(txtOutputDfcp.Text))
+        If Me.IsHandleCreated Then UpdateResultOutputDfcp(CInt(Val(txtOutputDfcp.Text)))
     End Sub
 
     Private Sub txtVirtualDfcp_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVirtualDfcp.Enter
@@ -146,7 +146,7 @@ Partial Public Class frmWordFinder
         If Val(txtVirtualDfcp.Text) < 1 Then txtVirtualDfcp.Text = 1
         ' Dfcp virtual points go up to 2032, against 1000 for Mcpplus.
         If Val(txtVirtualDfcp.Text) > 2032 Then txtVirtualDfcp.Text = 2032
-        If Me.IsHandleCreated Then UpdateResultVirtualDfcp(CInt(txtVirtualDfcp.Text), 0, 0)
+        If Me.IsHandleCreated Then UpdateResultVirtualDfcp(CInt(Val(txtVirtualDfcp.Text)), 0, 0)
     End Sub
 
     Private Sub txtRegisterDfcp_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegisterDfcp.Enter
@@ -170,7 +170,7 @@ Partial Public Class frmWordFinder
         If Val(txtRegisterDfcp.Text) <= 0 Then txtRegisterDfcp.Text = 0
         ' Dfcp registers and counters both span 0–1023.
         If Val(txtRegisterDfcp.Text) > 1023 Then txtRegisterDfcp.Text = 1023
-        If Me.IsHandleCreated Then UpdateResultRegisterDfcp(CInt(txtRegisterDfcp.Text))
+        If Me.IsHandleCreated Then UpdateResultRegisterDfcp(CInt(Val(txtRegisterDfcp.Text)))
     End Sub
 
     Private Sub txtCounterDfcp_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCounterDfcp.Enter
@@ -191,7 +191,7 @@ Partial Public Class frmWordFinder
 
         If Val(txtCounterDfcp.Text) <= 0 Then txtCounterDfcp.Text = 0
         If Val(txtCounterDfcp.Text) > 1023 Then txtCounterDfcp.Text = 1023
-        If Me.IsHandleCreated Then UpdateResultCounterDfcp(CInt(txtCounterDfcp.Text))
+        If Me.IsHandleCreated Then UpdateResultCounterDfcp(CInt(Val(txtCounterDfcp.Text)))
     End Sub
 
     Private Sub txtInputDfts_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInputDfts.Enter
@@ -212,7 +212,7 @@ Partial Public Class frmWordFinder
 
         If Val(txtInputDfts.Text) < 1 Then txtInputDfts.Text = 1
         If Val(txtInputDfts.Text) > 255 Then txtInputDfts.Text = 255
-        If Me.IsHandleCreated Then UpdateResultInputDfts(CInt(txtInputDfts.Text))
+        If Me.IsHandleCreated Then UpdateResultInputDfts(CInt(Val(txtInputDfts.Text)))
     End Sub
 
     Private Sub txtOutputDfts_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOutputDfts.Enter
@@ -233,7 +233,7 @@ Partial Public Class frmWordFinder
 
         If Val(txtOutputDfts.Text) < 1 Then txtOutputDfts.Text = 1
         If Val(txtOutputDfts.Text) > 255 Then txtOutputDfts.Text = 255
-        If Me.IsHandleCreated Then UpdateResultOutputDfts(CInt(txtOutputDfts.Text))
+        If Me.IsHandleCreated Then UpdateResultOutputDfts(CInt(Val(txtOutputDfts.Text)))
     End Sub
 
     Private Sub txtIdDfck2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIdDfck2.Enter
@@ -251,9 +251,9 @@ Partial Public Class frmWordFinder
         ' mode, so they clamp and refresh in either mode.
         If Val(txtIdDfck2.Text) < 1 Then txtIdDfck2.Text = 1
         If Val(txtIdDfck2.Text) > 8 Then txtIdDfck2.Text = 8
-        ' Both Dfck2 boxes are read on every change, so each must hold numeric text for CInt. Each
+        ' Both Dfck2 boxes are read on every change; Val reads the leading digits of each. Each
         ' box's own handler keeps its value within range: 1–8 for the id and 1–20 for the zone.
-        If Me.IsHandleCreated Then UpdateResultInputDfck2(CInt(txtIdDfck2.Text), CInt(txtZoneDfck2.Text))
+        If Me.IsHandleCreated Then UpdateResultInputDfck2(CInt(Val(txtIdDfck2.Text)), CInt(Val(txtZoneDfck2.Text)))
     End Sub
     Private Sub txtZoneDfck2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtZoneDfck2.Enter
         txtZoneDfck2.SelectAll()
@@ -268,14 +268,14 @@ Partial Public Class frmWordFinder
     Private Sub txtZoneDfck2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZoneDfck2.TextChanged
         If Val(txtZoneDfck2.Text) < 1 Then txtZoneDfck2.Text = 1
         If Val(txtZoneDfck2.Text) > 20 Then txtZoneDfck2.Text = 20
-        If Me.IsHandleCreated Then UpdateResultInputDfck2(CInt(txtIdDfck2.Text), CInt(txtZoneDfck2.Text))
+        If Me.IsHandleCreated Then UpdateResultInputDfck2(CInt(Val(txtIdDfck2.Text)), CInt(Val(txtZoneDfck2.Text)))
     End Sub
     ''' <summary>
     ''' CheckedChanged fires both when this option is set and when it is cleared. That lets this one
     ''' handler cover switching the option either way.
     ''' </summary>
     Private Sub optDfck2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optDecDfck2.CheckedChanged
-        UpdateResultInputDfck2(CInt(txtIdDfck2.Text), CInt(txtZoneDfck2.Text))
+        UpdateResultInputDfck2(CInt(Val(txtIdDfck2.Text)), CInt(Val(txtZoneDfck2.Text)))
         ChangeCellColorDfck2()
     End Sub
     Private Sub txtIdDfcl_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIdDfcl.Enter
@@ -293,7 +293,7 @@ Partial Public Class frmWordFinder
         If Val(txtIdDfcl.Text) > 15 Then txtIdDfcl.Text = 15
         ' All three Dfcl boxes are read on every change. Their own handlers keep the id within
         ' 1–15, the zone within 1–4 and the point within 1–8.
-        If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(txtIdDfcl.Text), CInt(txtZoneDfcl.Text), CInt(txtPointDfcl.Text))
+        If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(Val(txtIdDfcl.Text)), CInt(Val(txtZoneDfcl.Text)), CInt(Val(txtPointDfcl.Text)))
     End Sub
     Private Sub txtZoneDfcl_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtZoneDfcl.Enter
         txtZoneDfcl.SelectAll()
@@ -308,7 +308,7 @@ Partial Public Class frmWordFinder
     Private Sub txtZoneDfcl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZoneDfcl.TextChanged
         If Val(txtZoneDfcl.Text) < 1 Then txtZoneDfcl.Text = 1
         If Val(txtZoneDfcl.Text) > 4 Then txtZoneDfcl.Text = 4
-        If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(txtIdDfcl.Text), CInt(txtZoneDfcl.Text), CInt(txtPointDfcl.Text))
+        If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(Val(txtIdDfcl.Text)), CInt(Val(txtZoneDfcl.Text)), CInt(Val(txtPointDfcl.Text)))
     End Sub
     Private Sub txtPointDfcl_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPointDfcl.Enter
         txtPointDfcl.SelectAll()
@@ -323,13 +323,13 @@ Partial Public Class frmWordFinder
     Private Sub txtPointDfcl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPointDfcl.TextChanged
         If Val(txtPointDfcl.Text) < 1 Then txtPointDfcl.Text = 1
         If Val(txtPointDfcl.Text) > 8 Then txtPointDfcl.Text = 8
-        If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(txtIdDfcl.Text), CInt(txtZoneDfcl.Text), CInt(txtPointDfcl.Text))
+        If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(Val(txtIdDfcl.Text)), CInt(Val(txtZoneDfcl.Text)), CInt(Val(txtPointDfcl.Text)))
     End Sub
     ''' <summary>
     ''' As with Dfck2, this fires on both set and clear, so one handler covers both directions.
     ''' </summary>
     Private Sub optDecDfcl_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optDecDfcl.CheckedChanged
-        UpdateResultInputDfcl(CInt(txtIdDfcl.Text), CInt(txtZoneDfcl.Text), CInt(txtPointDfcl.Text))
+        UpdateResultInputDfcl(CInt(Val(txtIdDfcl.Text)), CInt(Val(txtZoneDfcl.Text)), CInt(Val(txtPointDfcl.Text)))
         ChangeCellColorDfcl()
     End Sub
 
@@ -377,7 +377,7 @@ Partial Public Class frmWordFinder
             txtHexWordInputMcpxt.BackColor = Color.White
             ' In source mode only the word value is read from the form, and the second argument is
             ' always 0 here.
-            UpdateResultInputMcpxt(CInt(txtDecWordInputMcpxt.Text), 0)
+            UpdateResultInputMcpxt(CInt(Val(txtDecWordInputMcpxt.Text)), 0)
 
             txtOutputMcpxt.ReadOnly = True
             txtOutputMcpxt.BackColor = Color.Yellow
@@ -389,7 +389,7 @@ Partial Public Class frmWordFinder
             txtDecWordOutputMcpxt.BackColor = Color.White
             txtHexWordOutputMcpxt.ReadOnly = False
             txtHexWordOutputMcpxt.BackColor = Color.White
-            UpdateResultOutputMcpxt(CInt(txtDecWordOutputMcpxt.Text), 0)
+            UpdateResultOutputMcpxt(CInt(Val(txtDecWordOutputMcpxt.Text)), 0)
 
 
             txtVirtualMcpxt.ReadOnly = True
@@ -403,7 +403,7 @@ Partial Public Class frmWordFinder
             txtBitVirtualMcpxt.BackColor = Color.White
             ' Arguments are point, word, bit. Here the point is 0 and the word and bit come from
             ' the boxes, the reverse of the (point, 0, 0) call in word mode.
-            UpdateResultVirtualMcpxt(0, CInt(txtDecWordVirtualMcpxt.Text), CInt(txtBitVirtualMcpxt.Text))
+            UpdateResultVirtualMcpxt(0, CInt(Val(txtDecWordVirtualMcpxt.Text)), CInt(Val(txtBitVirtualMcpxt.Text)))
 
             txtRegisterMcpxt.ReadOnly = True
             txtRegisterMcpxt.BackColor = Color.Yellow
@@ -412,7 +412,7 @@ Partial Public Class frmWordFinder
             txtDecWordRegisterMcpxt.BackColor = Color.White
             txtHexWordRegisterMcpxt.ReadOnly = False
             txtHexWordRegisterMcpxt.BackColor = Color.White
-            UpdateResultRegisterMcpxt(CInt(txtDecWordRegisterMcpxt.Text))
+            UpdateResultRegisterMcpxt(CInt(Val(txtDecWordRegisterMcpxt.Text)))
 
             txtCounterMcpxt.ReadOnly = True
             txtCounterMcpxt.BackColor = Color.Yellow
@@ -421,7 +421,7 @@ Partial Public Class frmWordFinder
             txtDecWordCounterMcpxt.BackColor = Color.White
             txtHexWordCounterMcpxt.ReadOnly = False
             txtHexWordCounterMcpxt.BackColor = Color.White
-            UpdateResultCounterMcpxt(CInt(txtDecWordCounterMcpxt.Text))
+            UpdateResultCounterMcpxt(CInt(Val(txtDecWordCounterMcpxt.Text)))
         Else
             txtInputMcpxt.ReadOnly = False
             txtInputMcpxt.BackColor = Color.White
@@ -433,9 +433,9 @@ Partial Public Class frmWordFinder
             txtDecWordInputMcpxt.BackColor = Color.Yellow
             txtHexWordInputMcpxt.ReadOnly = True
             txtHexWordInputMcpxt.BackColor = Color.Cyan
-            ' CInt throws on empty or non-numeric text, so these boxes must already hold integers
+            ' Val reads only the leading digits, so text pasted with trailing letters still converts
             ' when the mode switches.
-            UpdateResultInputMcpxt(CInt(txtInputMcpxt.Text), CInt(txtChannelInputMcpxt.Text))
+            UpdateResultInputMcpxt(CInt(Val(txtInputMcpxt.Text)), CInt(Val(txtChannelInputMcpxt.Text)))
 
             txtOutputMcpxt.ReadOnly = False
             txtOutputMcpxt.BackColor = Color.White
@@ -447,7 +447,7 @@ Partial Public Class frmWordFinder
             txtDecWordOutputMcpxt.BackColor = Color.Yellow
             txtHexWordOutputMcpxt.ReadOnly = True
             txtHexWordOutputMcpxt.BackColor = Color.Cyan
-            UpdateResultOutputMcpxt(CInt(txtOutputMcpxt.Text), CInt(txtChannelOutputMcpxt.Text))
+            UpdateResultOutputMcpxt(CInt(Val(txtOutputMcpxt.Text)), CInt(Val(txtChannelOutputMcpxt.Text)))
 
             txtVirtualMcpxt.ReadOnly = False
             txtVirtualMcpxt.BackColor = Color.White
@@ -458,7 +458,7 @@ Partial Public Class frmWordFinder
             txtHexWordVirtualMcpxt.BackColor = Color.Cyan
             txtBitVirtualMcpxt.ReadOnly = True
             txtBitVirtualMcpxt.BackColor = Color.Yellow
-            UpdateResultVirtualMcpxt(CInt(txtVirtualMcpxt.Text), 0, 0)
+            UpdateResultVirtualMcpxt(CInt(Val(txtVirtualMcpxt.Text)), 0, 0)
 
             txtRegisterMcpxt.ReadOnly = False
             txtRegisterMcpxt.BackColor = Color.White
@@ -467,7 +467,7 @@ Partial Public Class frmWordFinder
             txtDecWordRegisterMcpxt.BackColor = Color.Yellow
             txtHexWordRegisterMcpxt.ReadOnly = True
             txtHexWordRegisterMcpxt.BackColor = Color.Cyan
-            UpdateResultRegisterMcpxt(CInt(txtRegisterMcpxt.Text))
+            UpdateResultRegisterMcpxt(CInt(Val(txtRegisterMcpxt.Text)))
 
             txtCounterMcpxt.ReadOnly = False
             txtCounterMcpxt.BackColor = Color.White
@@ -476,7 +476,7 @@ Partial Public Class frmWordFinder
             txtDecWordCounterMcpxt.BackColor = Color.Yellow
             txtHexWordCounterMcpxt.ReadOnly = True
             txtHexWordCounterMcpxt.BackColor = Color.Cyan
-            UpdateResultCounterMcpxt(CInt(txtCounterMcpxt.Text))
+            UpdateResultCounterMcpxt(CInt(Val(txtCounterMcpxt.Text)))
         End If
     End Sub
 End Class

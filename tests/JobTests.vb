@@ -18,6 +18,11 @@ Public Class JobTests
             Assert.Equal("2050 0802", Texts(.txtDecWordRegisterMcpxt, .txtHexWordRegisterMcpxt))
             .txtCounterMcpxt.Text = "3"
             Assert.Equal("3075 0C03", Texts(.txtDecWordCounterMcpxt, .txtHexWordCounterMcpxt))
+            ' Pasted text skips the key filter: its leading digits count, and leaving drops the rest.
+            .txtInputMcpxt.Text = "45x" : Raise(.txtInputMcpxt, "OnLostFocus")
+            Assert.Equal("45 301", Texts(.txtInputMcpxt, .txtDecWordInputMcpxt))
+            .txtOutputMcpxt.Text = "61x" : Raise(.txtOutputMcpxt, "OnLostFocus")
+            Assert.Equal("61 701", Texts(.txtOutputMcpxt, .txtDecWordOutputMcpxt))
         End With
     End Sub
 
@@ -31,6 +36,8 @@ Public Class JobTests
             Assert.Equal("60 2", Texts(.txtOutputMcpxt, .txtChannelOutputMcpxt))
             .txtDecWordVirtualMcpxt.Text = "1154" : .txtBitVirtualMcpxt.Text = "1"
             Assert.Equal("18", .txtVirtualMcpxt.Text)
+            .txtBitVirtualMcpxt.Text = "12" : .txtHexWordVirtualMcpxt.Text = "0483"
+            Assert.Equal("45", .txtVirtualMcpxt.Text)
             .txtDecWordRegisterMcpxt.Text = "2050"
             Assert.Equal("2", .txtRegisterMcpxt.Text)
             .txtDecWordCounterMcpxt.Text = "3075"
@@ -51,6 +58,8 @@ Public Class JobTests
             Assert.Equal("256 0100", Texts(.txtDecWordOutputMcpplus, .txtHexWordOutputMcpplus))
             .txtVirtualMcpplus.Text = "9"
             Assert.Equal("515 0203 0", Texts(.txtDecWordVirtualMcpplus, .txtHexWordVirtualMcpplus, .txtBitVirtualMcpplus))
+            .txtVirtualMcpplus.Text = "10x"
+            Assert.Equal("515 1", Texts(.txtDecWordVirtualMcpplus, .txtBitVirtualMcpplus))
             .chkCounterMcpplus.Checked = True : .txtCounterMcpplus.Text = "511"
             Assert.Equal("510 1791 06FF", Texts(.txtCounterMcpplus, .txtDecWordCounterMcpplus, .txtHexWordCounterMcpplus))
         End With
@@ -96,6 +105,8 @@ Public Class JobTests
             Assert.Equal("16", .txtOutputDfcp.Text)
             .txtDecWordVirtualDfcp.Text = "1155" : .txtBitVirtualDfcp.Text = "3"
             Assert.Equal("36", .txtVirtualDfcp.Text)
+            .txtBitVirtualDfcp.Text = "12" : .txtHexWordVirtualDfcp.Text = "0484"
+            Assert.Equal("61", .txtVirtualDfcp.Text)
             .txtDecWordRegisterDfcp.Text = "2060"
             Assert.Equal("12", .txtRegisterDfcp.Text)
             .txtHexWordCounterDfcp.Text = "0C08"

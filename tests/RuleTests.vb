@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>The rules the jobs rest on: range clamps, word gaps, LostFocus floors and key
@@ -59,6 +60,34 @@ Public Class RuleTests
             Raise(.txtDecWordAnalogInputMcpplus, "OnLostFocus")
             Assert.Equal("6201 1839 7 1", Texts(.txtDecWordAnalogInputMcpplus, .txtHexWordAnalogInputMcpplus, .txtAnalogInputMcpplus, .txtChannelAnalogInputMcpplus))
         End With
+    End Sub
+
+    <Fact>
+    Public Sub PastedDigitsWithTrailingLettersAreReadInEveryBoxAndStep()
+        ' Pasting skips the key filters. Each box the user can edit, in either mode, takes "7x"
+        ' and is left; then every tab, the 8/16 Bit box, Hex and the same mode again are clicked.
+        Dim boxes As New List(Of TextBox), pending As New Stack(Of Control)({Form})
+        While pending.Count > 0
+            For Each child As Control In pending.Pop().Controls
+                pending.Push(child)
+                If TypeOf child Is TextBox Then boxes.Add(DirectCast(child, TextBox))
+            Next
+        End While
+        For Each mode In {Form.smnuFinderWord, Form.smnuFinderSource}
+            mode.PerformClick()
+            For Each box In boxes.Where(Function(b) Not b.ReadOnly).ToList()
+                box.Text = "7x"
+                Raise(box, "OnLostFocus")
+            Next
+            For Each page As TabPage In Form.tabDevice.TabPages
+                ClickTab(page)
+            Next
+            Raise(Form.chkCounterMcpplus, "OnClick")
+            Form.optHexDfck2.Checked = True
+            Form.optHexDfcl.Checked = True
+            mode.PerformClick()
+        Next
+        Assert.Equal("7 7 1", Texts(Form.txtDecWordInputMcpxt, Form.txtInputMcpxt, Form.txtChannelInputMcpxt))
     End Sub
 
     <Fact>
