@@ -127,7 +127,7 @@ Partial Class frmWordFinder
         Me.lblDecAnalogInputMcpplus = New System.Windows.Forms.Label()
         Me.lblWordAnalogInputMcpplus = New System.Windows.Forms.Label()
         Me.lblChannelAnalogInputMcpplus = New System.Windows.Forms.Label()
-        Me.lbAnaloglInputMcpplus = New System.Windows.Forms.Label()
+        Me.lblAnalogInputMcpplus = New System.Windows.Forms.Label()
         Me.txtHexWordAnalogInputMcpplus = New System.Windows.Forms.TextBox()
         Me.txtDecWordAnalogInputMcpplus = New System.Windows.Forms.TextBox()
         Me.txtChannelAnalogInputMcpplus = New System.Windows.Forms.TextBox()
@@ -1329,7 +1329,7 @@ Partial Class frmWordFinder
         Me.grpAnalogInputMcpplus.Controls.Add(Me.lblDecAnalogInputMcpplus)
         Me.grpAnalogInputMcpplus.Controls.Add(Me.lblWordAnalogInputMcpplus)
         Me.grpAnalogInputMcpplus.Controls.Add(Me.lblChannelAnalogInputMcpplus)
-        Me.grpAnalogInputMcpplus.Controls.Add(Me.lbAnaloglInputMcpplus)
+        Me.grpAnalogInputMcpplus.Controls.Add(Me.lblAnalogInputMcpplus)
         Me.grpAnalogInputMcpplus.Controls.Add(Me.txtHexWordAnalogInputMcpplus)
         Me.grpAnalogInputMcpplus.Controls.Add(Me.txtDecWordAnalogInputMcpplus)
         Me.grpAnalogInputMcpplus.Controls.Add(Me.txtChannelAnalogInputMcpplus)
@@ -1377,14 +1377,14 @@ Partial Class frmWordFinder
         Me.lblChannelAnalogInputMcpplus.TabIndex = 2
         Me.lblChannelAnalogInputMcpplus.Text = "Channel:"
         '
-        'lbAnaloglInputMcpplus
+        'lblAnalogInputMcpplus
         '
-        Me.lbAnaloglInputMcpplus.AutoSize = True
-        Me.lbAnaloglInputMcpplus.Location = New System.Drawing.Point(6, 34)
-        Me.lbAnaloglInputMcpplus.Name = "lbAnaloglInputMcpplus"
-        Me.lbAnaloglInputMcpplus.Size = New System.Drawing.Size(34, 13)
-        Me.lbAnaloglInputMcpplus.TabIndex = 0
-        Me.lbAnaloglInputMcpplus.Text = "Input:"
+        Me.lblAnalogInputMcpplus.AutoSize = True
+        Me.lblAnalogInputMcpplus.Location = New System.Drawing.Point(6, 34)
+        Me.lblAnalogInputMcpplus.Name = "lblAnalogInputMcpplus"
+        Me.lblAnalogInputMcpplus.Size = New System.Drawing.Size(34, 13)
+        Me.lblAnalogInputMcpplus.TabIndex = 0
+        Me.lblAnalogInputMcpplus.Text = "Input:"
         '
         'txtHexWordAnalogInputMcpplus
         '

@@ -13,7 +13,7 @@ Partial Public Class frmWordFinder
     '-----
     '-----
 
-#Region "TextBox - McpplusPlus"
+#Region "TextBox - Mcpplus"
     ''' <summary>
     ''' On leaving the box, raises the Mcpplus virtual word to at least 0202 hex (514) and writes
     ''' its decimal form. The floor waits for LostFocus because typing 0202 passes through 2 and 20,

@@ -149,7 +149,7 @@ Partial Class frmWordFinder
     Friend WithEvents lblDecAnalogInputMcpplus As System.Windows.Forms.Label
     Friend WithEvents lblWordAnalogInputMcpplus As System.Windows.Forms.Label
     Friend WithEvents lblChannelAnalogInputMcpplus As System.Windows.Forms.Label
-    Friend WithEvents lbAnaloglInputMcpplus As System.Windows.Forms.Label
+    Friend WithEvents lblAnalogInputMcpplus As System.Windows.Forms.Label
     Friend WithEvents txtHexWordAnalogInputMcpplus As System.Windows.Forms.TextBox
     Friend WithEvents txtDecWordAnalogInputMcpplus As System.Windows.Forms.TextBox
     Friend WithEvents txtChannelAnalogInputMcpplus As System.Windows.Forms.TextBox
