@@ -7,23 +7,22 @@ Module modFunction
 
 #Region "Function for Word Finder"
     Sub UpdateResultInputMcpxt(ByVal Input As Integer, Optional ByVal Channel As Integer = 0)
-        Dim N As Integer
         ' With smnuFinderWord unchecked, a word address is turned back into a point. With it
         ' checked, a point and channel are turned into their word.
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
             ' Each channel covers 128 words starting at word 0, so word 300 shows as point 44
             ' on channel 3. Every word of 384 or more falls to channel 4, however large.
-            If (Input < 128) Then
+            If (Input < MCPXT_OFFSET_INCH2) Then
                 frmWordFinder.txtInputMcpxt.Text = Input
                 frmWordFinder.txtChannelInputMcpxt.Text = "1"
-            ElseIf (Input < 256) Then
-                frmWordFinder.txtInputMcpxt.Text = Input - 128
+            ElseIf (Input < MCPXT_OFFSET_INCH3) Then
+                frmWordFinder.txtInputMcpxt.Text = Input - MCPXT_OFFSET_INCH2
                 frmWordFinder.txtChannelInputMcpxt.Text = "2"
-            ElseIf (Input < 384) Then
-                frmWordFinder.txtInputMcpxt.Text = Input - 256
+            ElseIf (Input < MCPXT_OFFSET_INCH4) Then
+                frmWordFinder.txtInputMcpxt.Text = Input - MCPXT_OFFSET_INCH3
                 frmWordFinder.txtChannelInputMcpxt.Text = "3"
             Else
-                frmWordFinder.txtInputMcpxt.Text = Input - 384
+                frmWordFinder.txtInputMcpxt.Text = Input - MCPXT_OFFSET_INCH4
                 frmWordFinder.txtChannelInputMcpxt.Text = "4"
             End If
         Else
@@ -37,50 +36,49 @@ Module modFunction
                     ' decimal box holds the full value.
                     frmWordFinder.txtHexWordInputMcpxt.Text = Right("0000" & Hex(Input), 4)
                 Case 2
-                    frmWordFinder.txtDecWordInputMcpxt.Text = Input + 128
-                    frmWordFinder.txtHexWordInputMcpxt.Text = Right("0000" & Hex(Input + 128), 4)
+                    frmWordFinder.txtDecWordInputMcpxt.Text = Input + MCPXT_OFFSET_INCH2
+                    frmWordFinder.txtHexWordInputMcpxt.Text = Right("0000" & Hex(Input + MCPXT_OFFSET_INCH2), 4)
                 Case 3
-                    frmWordFinder.txtDecWordInputMcpxt.Text = Input + 256
-                    frmWordFinder.txtHexWordInputMcpxt.Text = Right("0000" & Hex(Input + 256), 4)
+                    frmWordFinder.txtDecWordInputMcpxt.Text = Input + MCPXT_OFFSET_INCH3
+                    frmWordFinder.txtHexWordInputMcpxt.Text = Right("0000" & Hex(Input + MCPXT_OFFSET_INCH3), 4)
                 Case 4
-                    frmWordFinder.txtDecWordInputMcpxt.Text = Input + 384
-                    frmWordFinder.txtHexWordInputMcpxt.Text = Right("0000" & Hex(Input + 384), 4)
+                    frmWordFinder.txtDecWordInputMcpxt.Text = Input + MCPXT_OFFSET_INCH4
+                    frmWordFinder.txtHexWordInputMcpxt.Text = Right("0000" & Hex(Input + MCPXT_OFFSET_INCH4), 4)
             End Select
         End If
     End Sub
 
     Sub UpdateResultOutputMcpxt(ByVal Output As Integer, Optional ByVal Channel As Integer = 0)
-        Dim N As Integer
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
             ' Same 128-word channels as the inputs, starting at word 512. Word 700 shows as
             ' point 60 on channel 2.
-            If (Output < 640) Then
-                frmWordFinder.txtOutputMcpxt.Text = Output - 512
+            If (Output < MCPXT_OFFSET_OUTCH2) Then
+                frmWordFinder.txtOutputMcpxt.Text = Output - MCPXT_OFFSET_OUTCH1
                 frmWordFinder.txtChannelOutputMcpxt.Text = "1"
-            ElseIf (Output < 768) Then
-                frmWordFinder.txtOutputMcpxt.Text = Output - 640
+            ElseIf (Output < MCPXT_OFFSET_OUTCH3) Then
+                frmWordFinder.txtOutputMcpxt.Text = Output - MCPXT_OFFSET_OUTCH2
                 frmWordFinder.txtChannelOutputMcpxt.Text = "2"
-            ElseIf (Output < 896) Then
-                frmWordFinder.txtOutputMcpxt.Text = Output - 768
+            ElseIf (Output < MCPXT_OFFSET_OUTCH4) Then
+                frmWordFinder.txtOutputMcpxt.Text = Output - MCPXT_OFFSET_OUTCH3
                 frmWordFinder.txtChannelOutputMcpxt.Text = "3"
             Else
-                frmWordFinder.txtOutputMcpxt.Text = Output - 896
+                frmWordFinder.txtOutputMcpxt.Text = Output - MCPXT_OFFSET_OUTCH4
                 frmWordFinder.txtChannelOutputMcpxt.Text = "4"
             End If
         Else
             Select Case Channel
                 Case 1
-                    frmWordFinder.txtDecWordOutputMcpxt.Text = Output + 512
-                    frmWordFinder.txtHexWordOutputMcpxt.Text = Right("0000" & Hex(Output + 512), 4)
+                    frmWordFinder.txtDecWordOutputMcpxt.Text = Output + MCPXT_OFFSET_OUTCH1
+                    frmWordFinder.txtHexWordOutputMcpxt.Text = Right("0000" & Hex(Output + MCPXT_OFFSET_OUTCH1), 4)
                 Case 2
-                    frmWordFinder.txtDecWordOutputMcpxt.Text = Output + 640
-                    frmWordFinder.txtHexWordOutputMcpxt.Text = Right("0000" & Hex(Output + 640), 4)
+                    frmWordFinder.txtDecWordOutputMcpxt.Text = Output + MCPXT_OFFSET_OUTCH2
+                    frmWordFinder.txtHexWordOutputMcpxt.Text = Right("0000" & Hex(Output + MCPXT_OFFSET_OUTCH2), 4)
                 Case 3
-                    frmWordFinder.txtDecWordOutputMcpxt.Text = Output + 768
-                    frmWordFinder.txtHexWordOutputMcpxt.Text = Right("0000" & Hex(Output + 768), 4)
+                    frmWordFinder.txtDecWordOutputMcpxt.Text = Output + MCPXT_OFFSET_OUTCH3
+                    frmWordFinder.txtHexWordOutputMcpxt.Text = Right("0000" & Hex(Output + MCPXT_OFFSET_OUTCH3), 4)
                 Case 4
-                    frmWordFinder.txtDecWordOutputMcpxt.Text = Output + 896
-                    frmWordFinder.txtHexWordOutputMcpxt.Text = Right("0000" & Hex(Output + 896), 4)
+                    frmWordFinder.txtDecWordOutputMcpxt.Text = Output + MCPXT_OFFSET_OUTCH4
+                    frmWordFinder.txtHexWordOutputMcpxt.Text = Right("0000" & Hex(Output + MCPXT_OFFSET_OUTCH4), 4)
             End Select
         End If
     End Sub
@@ -90,11 +88,11 @@ Module modFunction
             ' Here Virtual = 0, not smnuFinderWord, selects the word-to-point direction, with
             ' Add and Bit giving the word and bit. Virtual points are 1-based with 16 per
             ' word: Virtual 17 gives word 1154 bit 0, and word 1154 bit 0 gives back 17.
-            frmWordFinder.txtVirtualMcpxt.Text = (Add - 1153) * 16 + Bit + 1
+            frmWordFinder.txtVirtualMcpxt.Text = (Add - MCPXT_OFFSET_V) * 16 + Bit + 1
             Exit Sub
         Else
-            frmWordFinder.txtDecWordVirtualMcpxt.Text = 1153 + ([Virtual] - 1) \ 16
-            frmWordFinder.txtHexWordVirtualMcpxt.Text = Right("0000" & Hex(1153 + ([Virtual] - 1) \ 16), 4)
+            frmWordFinder.txtDecWordVirtualMcpxt.Text = MCPXT_OFFSET_V + ([Virtual] - 1) \ 16
+            frmWordFinder.txtHexWordVirtualMcpxt.Text = Right("0000" & Hex(MCPXT_OFFSET_V + ([Virtual] - 1) \ 16), 4)
             frmWordFinder.txtBitVirtualMcpxt.Text = ([Virtual] - 1) Mod 16
         End If
     End Sub
@@ -102,20 +100,20 @@ Module modFunction
     Sub UpdateResultRegisterMcpxt(ByVal Register As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
             ' Register words start at 2048, so word 2050 shows register 2.
-            frmWordFinder.txtRegisterMcpxt.Text = Register - 2048
+            frmWordFinder.txtRegisterMcpxt.Text = Register - MCPXT_OFFSET_R
         Else
-            frmWordFinder.txtDecWordRegisterMcpxt.Text = 2048 + Register
-            frmWordFinder.txtHexWordRegisterMcpxt.Text = Right("0000" & Hex(2048 + Register), 4)
+            frmWordFinder.txtDecWordRegisterMcpxt.Text = MCPXT_OFFSET_R + Register
+            frmWordFinder.txtHexWordRegisterMcpxt.Text = Right("0000" & Hex(MCPXT_OFFSET_R + Register), 4)
         End If
     End Sub
 
     Sub UpdateResultCounterMcpxt(ByVal Counter As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
             ' Counter words start at 3072, so word 3075 shows counter 3.
-            frmWordFinder.txtCounterMcpxt.Text = Counter - 3072
+            frmWordFinder.txtCounterMcpxt.Text = Counter - MCPXT_OFFSET_C
         Else
-            frmWordFinder.txtDecWordCounterMcpxt.Text = 3072 + Counter
-            frmWordFinder.txtHexWordCounterMcpxt.Text = Right("0000" & Hex(3072 + Counter), 4)
+            frmWordFinder.txtDecWordCounterMcpxt.Text = MCPXT_OFFSET_C + Counter
+            frmWordFinder.txtHexWordCounterMcpxt.Text = Right("0000" & Hex(MCPXT_OFFSET_C + Counter), 4)
         End If
     End Sub
 
@@ -138,34 +136,34 @@ Module modFunction
             ' Each module takes 8 words from 6152, 2 words per channel, 4 channels. Word 6165
             ' gives module 13 \ 8 + 1 = 2 and channel (13 \ 2 Mod 4) + 1 = 3. Integer division
             ' binds tighter than Mod.
-            frmWordFinder.txtAnalogInputMcpplus.Text = (Input - 6152) \ 8 + 1
-            frmWordFinder.txtChannelAnalogInputMcpplus.Text = ((Input - 6152) \ 2 Mod 4) + 1
+            frmWordFinder.txtAnalogInputMcpplus.Text = (Input - MCPPLUS_OFFSET_AIN) \ 8 + 1
+            frmWordFinder.txtChannelAnalogInputMcpplus.Text = ((Input - MCPPLUS_OFFSET_AIN) \ 2 Mod 4) + 1
         Else
             ' Inverse of the above: Input 2, Channel 3 gives 8 + 4 + 6152 + 1 = 6165.
-            frmWordFinder.txtDecWordAnalogInputMcpplus.Text = (Input - 1) * 8 + 2 * (Channel - 1) + 6152 + 1
-            frmWordFinder.txtHexWordAnalogInputMcpplus.Text = Right("0000" & Hex((Input - 1) * 8 + 2 * (Channel - 1) + 6152 + 1), 4)
+            frmWordFinder.txtDecWordAnalogInputMcpplus.Text = (Input - 1) * 8 + 2 * (Channel - 1) + MCPPLUS_OFFSET_AIN + 1
+            frmWordFinder.txtHexWordAnalogInputMcpplus.Text = Right("0000" & Hex((Input - 1) * 8 + 2 * (Channel - 1) + MCPPLUS_OFFSET_AIN + 1), 4)
         End If
     End Sub
 
     Sub UpdateResultCounterInputMcpplus(ByVal Input As Integer, ByVal Channel As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
             ' Same layout as the analog inputs, with the block starting at 5128.
-            frmWordFinder.txtCounterInputMcpplus.Text = (Input - 5128) \ 8 + 1
-            frmWordFinder.txtChannelCounterInputMcpplus.Text = ((Input - 5128) \ 2 Mod 4) + 1
+            frmWordFinder.txtCounterInputMcpplus.Text = (Input - MCPPLUS_OFFSET_CIN) \ 8 + 1
+            frmWordFinder.txtChannelCounterInputMcpplus.Text = ((Input - MCPPLUS_OFFSET_CIN) \ 2 Mod 4) + 1
         Else
-            frmWordFinder.txtDecWordCounterInputMcpplus.Text = (Input - 1) * 8 + 2 * (Channel - 1) + 5128 + 1
-            frmWordFinder.txtHexWordCounterInputMcpplus.Text = Right("0000" & Hex((Input - 1) * 8 + 2 * (Channel - 1) + 5128 + 1), 4)
+            frmWordFinder.txtDecWordCounterInputMcpplus.Text = (Input - 1) * 8 + 2 * (Channel - 1) + MCPPLUS_OFFSET_CIN + 1
+            frmWordFinder.txtHexWordCounterInputMcpplus.Text = Right("0000" & Hex((Input - 1) * 8 + 2 * (Channel - 1) + MCPPLUS_OFFSET_CIN + 1), 4)
         End If
     End Sub
 
     Sub UpdateResultOutputMcpplus(ByVal Output As Integer)
 
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
-            ' &H80 is 128, so output 1 maps to word 130 and back.
-            frmWordFinder.txtOutputMcpplus.Text = Output - &H80 - 1
+            ' MCPPLUS_OFFSET_OUTPUT is 128, so output 1 maps to word 130 and back.
+            frmWordFinder.txtOutputMcpplus.Text = Output - MCPPLUS_OFFSET_OUTPUT - 1
         Else
-            frmWordFinder.txtDecWordOutputMcpplus.Text = Output + &H80 + 1
-            frmWordFinder.txtHexWordOutputMcpplus.Text = Right("0000" & Hex(Output + &H80 + 1), 4)
+            frmWordFinder.txtDecWordOutputMcpplus.Text = Output + MCPPLUS_OFFSET_OUTPUT + 1
+            frmWordFinder.txtHexWordOutputMcpplus.Text = Right("0000" & Hex(Output + MCPPLUS_OFFSET_OUTPUT + 1), 4)
         End If
     End Sub
 
@@ -173,22 +171,22 @@ Module modFunction
         If ([Virtual] = 0) Then
             ' Same scheme with 8 bits per word, starting after &H201. Virtual 9 gives word 515
             ' bit 0, and (515 - &H201 - 1) * 8 + 0 + 1 gives back 9.
-            frmWordFinder.txtVirtualMcpplus.Text = (Add - &H201 - 1) * 8 + Bit + 1
+            frmWordFinder.txtVirtualMcpplus.Text = (Add - MCPPLUS_OFFSET_VIN - 1) * 8 + Bit + 1
             Exit Sub
         Else
-            frmWordFinder.txtDecWordVirtualMcpplus.Text = &H201 + ([Virtual] - 1) \ 8 + 1
-            frmWordFinder.txtHexWordVirtualMcpplus.Text = Right("0000" & Hex(&H201 + ([Virtual] - 1) \ 8 + 1), 4)
+            frmWordFinder.txtDecWordVirtualMcpplus.Text = MCPPLUS_OFFSET_VIN + ([Virtual] - 1) \ 8 + 1
+            frmWordFinder.txtHexWordVirtualMcpplus.Text = Right("0000" & Hex(MCPPLUS_OFFSET_VIN + ([Virtual] - 1) \ 8 + 1), 4)
             frmWordFinder.txtBitVirtualMcpplus.Text = ([Virtual] - 1) Mod 8
         End If
     End Sub
 
     Sub UpdateResultCounterMcpplus(ByVal Input As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
-            ' &H500 is 1280, so counter 1 maps to word 1282 and back.
-            frmWordFinder.txtCounterMcpplus.Text = Input - &H500 - 1
+            ' MCPPLUS_OFFSET_COUNTER is 1280, so counter 1 maps to word 1282 and back.
+            frmWordFinder.txtCounterMcpplus.Text = Input - MCPPLUS_OFFSET_COUNTER - 1
         Else
-            frmWordFinder.txtDecWordCounterMcpplus.Text = Input + &H500 + 1
-            frmWordFinder.txtHexWordCounterMcpplus.Text = Right("0000" & Hex(Input + &H500 + 1), 4)
+            frmWordFinder.txtDecWordCounterMcpplus.Text = Input + MCPPLUS_OFFSET_COUNTER + 1
+            frmWordFinder.txtHexWordCounterMcpplus.Text = Right("0000" & Hex(Input + MCPPLUS_OFFSET_COUNTER + 1), 4)
         End If
     End Sub
 #End Region
@@ -208,40 +206,40 @@ Module modFunction
     Sub UpdateResultOutputDfcp(ByVal Output As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
             ' Outputs start at word 512, so word 520 shows output 8.
-            frmWordFinder.txtOutputDfcp.Text = Output - 512
+            frmWordFinder.txtOutputDfcp.Text = Output - DFCP_OFFSET_O
         Else
-            frmWordFinder.txtDecWordOutputDfcp.Text = Output + 512
-            frmWordFinder.txtHexWordOutputDfcp.Text = Right("0000" & Hex(Output + 512), 4)
+            frmWordFinder.txtDecWordOutputDfcp.Text = Output + DFCP_OFFSET_O
+            frmWordFinder.txtHexWordOutputDfcp.Text = Right("0000" & Hex(Output + DFCP_OFFSET_O), 4)
         End If
     End Sub
 
     Sub UpdateResultVirtualDfcp(ByVal [Virtual] As Integer, Optional ByVal Add As Integer = 0, Optional ByVal Bit As Integer = 0)
         If ([Virtual] = 0) Then
             ' Same 16-bits-per-word layout from word 1153 as the Mcpxt virtual points.
-            frmWordFinder.txtVirtualDfcp.Text = (Add - 1153) * 16 + Bit + 1
+            frmWordFinder.txtVirtualDfcp.Text = (Add - DFCP_OFFSET_V) * 16 + Bit + 1
             Exit Sub
         Else
-            frmWordFinder.txtDecWordVirtualDfcp.Text = 1153 + ([Virtual] - 1) \ 16
-            frmWordFinder.txtHexWordVirtualDfcp.Text = Right("0000" & Hex(1153 + ([Virtual] - 1) \ 16), 4)
+            frmWordFinder.txtDecWordVirtualDfcp.Text = DFCP_OFFSET_V + ([Virtual] - 1) \ 16
+            frmWordFinder.txtHexWordVirtualDfcp.Text = Right("0000" & Hex(DFCP_OFFSET_V + ([Virtual] - 1) \ 16), 4)
             frmWordFinder.txtBitVirtualDfcp.Text = ([Virtual] - 1) Mod 16
         End If
     End Sub
 
     Sub UpdateResultRegisterDfcp(ByVal Register As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
-            frmWordFinder.txtRegisterDfcp.Text = Register - 2048
+            frmWordFinder.txtRegisterDfcp.Text = Register - DFCP_OFFSET_R
         Else
-            frmWordFinder.txtDecWordRegisterDfcp.Text = 2048 + Register
-            frmWordFinder.txtHexWordRegisterDfcp.Text = Right("0000" & Hex(2048 + Register), 4)
+            frmWordFinder.txtDecWordRegisterDfcp.Text = DFCP_OFFSET_R + Register
+            frmWordFinder.txtHexWordRegisterDfcp.Text = Right("0000" & Hex(DFCP_OFFSET_R + Register), 4)
         End If
     End Sub
 
     Sub UpdateResultCounterDfcp(ByVal Counter As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
-            frmWordFinder.txtCounterDfcp.Text = Counter - 3072
+            frmWordFinder.txtCounterDfcp.Text = Counter - DFCP_OFFSET_C
         Else
-            frmWordFinder.txtDecWordCounterDfcp.Text = 3072 + Counter
-            frmWordFinder.txtHexWordCounterDfcp.Text = Right("0000" & Hex(3072 + Counter), 4)
+            frmWordFinder.txtDecWordCounterDfcp.Text = DFCP_OFFSET_C + Counter
+            frmWordFinder.txtHexWordCounterDfcp.Text = Right("0000" & Hex(DFCP_OFFSET_C + Counter), 4)
         End If
     End Sub
 
@@ -251,20 +249,20 @@ Module modFunction
     Sub UpdateResultInputDfts(ByVal Input As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
             ' The word is the point plus 1, so point 1 maps to word 2.
-            frmWordFinder.txtInputDfts.Text = Input - 1 - 0
+            frmWordFinder.txtInputDfts.Text = Input - MODBUS_OFFSET - DFTS_OFFSET_IN
         Else
-            frmWordFinder.txtDecWordInputDfts.Text = Input + 0 + 1
-            frmWordFinder.txtHexWordInputDfts.Text = Right("0000" & Hex(Input + 0 + 1), 4)
+            frmWordFinder.txtDecWordInputDfts.Text = Input + DFTS_OFFSET_IN + MODBUS_OFFSET
+            frmWordFinder.txtHexWordInputDfts.Text = Right("0000" & Hex(Input + DFTS_OFFSET_IN + MODBUS_OFFSET), 4)
         End If
     End Sub
 
     Sub UpdateResultOutputDfts(ByVal Output As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
-            ' &H100 is 256, so output 1 maps to word 258 and back.
-            frmWordFinder.txtOutputDfts.Text = Output - &H100 - 1
+            ' DFTS_OFFSET_OUT is 256, so output 1 maps to word 258 and back.
+            frmWordFinder.txtOutputDfts.Text = Output - DFTS_OFFSET_OUT - MODBUS_OFFSET
         Else
-            frmWordFinder.txtDecWordOutputDfts.Text = Output + &H100 + 1
-            frmWordFinder.txtHexWordOutputDfts.Text = Right("0000" & Hex(Output + &H100 + 1), 4)
+            frmWordFinder.txtDecWordOutputDfts.Text = Output + DFTS_OFFSET_OUT + MODBUS_OFFSET
+            frmWordFinder.txtHexWordOutputDfts.Text = Right("0000" & Hex(Output + DFTS_OFFSET_OUT + MODBUS_OFFSET), 4)
         End If
     End Sub
 
@@ -276,11 +274,11 @@ Module modFunction
         Dim K As Integer
         For Y As Integer = 0 To frmWordFinder.dgvAscii.ColumnCount - 1
             If frmWordFinder.optDecDfck2.Checked = True Then
-                frmWordFinder.dgvAscii.Item(Y, 0).Value = CDbl(&H8000) + 1280 * (ID - 1) + 64 * (Zone - 1) + Y
-                frmWordFinder.dgvAscii.Item(Y, 1).Value = CDbl(&H8000) + 1280 * (ID - 1) + 64 * (Zone - 1) + Y + 8
+                frmWordFinder.dgvAscii.Item(Y, 0).Value = DFCK2_OFFSET + 1280 * (ID - 1) + 64 * (Zone - 1) + Y
+                frmWordFinder.dgvAscii.Item(Y, 1).Value = DFCK2_OFFSET + 1280 * (ID - 1) + 64 * (Zone - 1) + Y + 8
             Else
-                frmWordFinder.dgvAscii.Item(Y, 0).Value = Right("0000" & Hex(CDbl(&H8000) + 1280 * (ID - 1) + 64 * (Zone - 1) + Y), 4)
-                frmWordFinder.dgvAscii.Item(Y, 1).Value = Right("0000" & Hex(CDbl(&H8000) + 1280 * (ID - 1) + 64 * (Zone - 1) + Y + 8), 4)
+                frmWordFinder.dgvAscii.Item(Y, 0).Value = Right("0000" & Hex(DFCK2_OFFSET + 1280 * (ID - 1) + 64 * (Zone - 1) + Y), 4)
+                frmWordFinder.dgvAscii.Item(Y, 1).Value = Right("0000" & Hex(DFCK2_OFFSET + 1280 * (ID - 1) + 64 * (Zone - 1) + Y + 8), 4)
             End If
         Next
         For Y As Integer = 0 To frmWordFinder.dgvTimeSlot.RowCount - 1
@@ -307,10 +305,10 @@ Module modFunction
         End If
         If frmWordFinder.optDecDfck2.Checked = True Then
             ' The reset word depends only on ID, not Zone: &H84FF for ID 1, &H89FF for ID 2.
-            frmWordFinder.txtResetDfck2.Text = CDbl(&H84FF) + 1280 * (ID - 1)
+            frmWordFinder.txtResetDfck2.Text = RESET_DFCK2_OFFSET + 1280 * (ID - 1)
             frmWordFinder.lblDecHexDfck2b.Text = "Dec"
         Else
-            frmWordFinder.txtResetDfck2.Text = Right("0000" & Hex(CDbl(&H84FF) + 1280 * (ID - 1)), 4)
+            frmWordFinder.txtResetDfck2.Text = Right("0000" & Hex(RESET_DFCK2_OFFSET + 1280 * (ID - 1)), 4)
             frmWordFinder.lblDecHexDfck2b.Text = "Hex"
         End If
     End Sub
@@ -363,11 +361,11 @@ Module modFunction
                 ' The winter and summer rows differ by &H200 (512) words, and each ID advances
                 ' 1024 words. For ID 1 the winter row starts at &HA87C and the summer row at
                 ' &HAA7C.
-                frmWordFinder.dgvSetPoint.Item(I, 0).Value = CDbl(&HA87C) + I + 1024 * (ID - 1)
-                frmWordFinder.dgvSetPoint.Item(I, 1).Value = CDbl(&HA87C) + I + 1024 * (ID - 1) + &H200
+                frmWordFinder.dgvSetPoint.Item(I, 0).Value = DFCL_SETPOINTADD + I + 1024 * (ID - 1)
+                frmWordFinder.dgvSetPoint.Item(I, 1).Value = DFCL_SETPOINTADD + I + 1024 * (ID - 1) + &H200
             Else
-                frmWordFinder.dgvSetPoint.Item(I, 0).Value = Right("0000" & Hex(CDbl(&HA87C) + I + 1024 * (ID - 1)), 4)
-                frmWordFinder.dgvSetPoint.Item(I, 1).Value = Right("0000" & Hex(CDbl(&HA87C) + I + 1024 * (ID - 1) + &H200), 4)
+                frmWordFinder.dgvSetPoint.Item(I, 0).Value = Right("0000" & Hex(DFCL_SETPOINTADD + I + 1024 * (ID - 1)), 4)
+                frmWordFinder.dgvSetPoint.Item(I, 1).Value = Right("0000" & Hex(DFCL_SETPOINTADD + I + 1024 * (ID - 1) + &H200), 4)
             End If
         Next
         ' Temp keeps the index the first loop stopped at, which is ColumnCount - 2. The last
@@ -376,11 +374,11 @@ Module modFunction
         Temp = I
         For I = Temp To frmWordFinder.dgvSetPoint.ColumnCount - 1
             If frmWordFinder.optDecDfcl.Checked = True Then
-                frmWordFinder.dgvSetPoint.Item(I, 0).Value = CDbl(&HA8FC) + (I - Temp) + 1024 * (ID - 1)
-                frmWordFinder.dgvSetPoint.Item(I, 1).Value = CDbl(&HA8FC) + (I - Temp) + 1024 * (ID - 1) + &H200
+                frmWordFinder.dgvSetPoint.Item(I, 0).Value = DFCL_SETPOINT2ADD + (I - Temp) + 1024 * (ID - 1)
+                frmWordFinder.dgvSetPoint.Item(I, 1).Value = DFCL_SETPOINT2ADD + (I - Temp) + 1024 * (ID - 1) + &H200
             Else
-                frmWordFinder.dgvSetPoint.Item(I, 0).Value = Right("0000" & Hex(CDbl(&HA8FC) + (I - Temp) + 1024 * (ID - 1)), 4)
-                frmWordFinder.dgvSetPoint.Item(I, 1).Value = Right("0000" & Hex(CDbl(&HA8FC) + (I - Temp) + 1024 * (ID - 1) + &H200), 4)
+                frmWordFinder.dgvSetPoint.Item(I, 0).Value = Right("0000" & Hex(DFCL_SETPOINT2ADD + (I - Temp) + 1024 * (ID - 1)), 4)
+                frmWordFinder.dgvSetPoint.Item(I, 1).Value = Right("0000" & Hex(DFCL_SETPOINT2ADD + (I - Temp) + 1024 * (ID - 1) + &H200), 4)
             End If
         Next
         Dim N As Integer = 0
@@ -390,21 +388,21 @@ Module modFunction
                 ' words, a point 2 words and an ID 1024 words. For ID 1, Zone 1, Point 1 the
                 ' first pair reads &HA800/&HA801 and &HAA00/&HAA01, and the next pair reads
                 ' &HA810/&HA811.
-                frmWordFinder.dgvOperation.Item(I, 0).Value = CDbl(&HA800) + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + 16 * N
-                frmWordFinder.dgvOperation.Item(I, 1).Value = CDbl(&HA800) + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + 16 * N + 1
+                frmWordFinder.dgvOperation.Item(I, 0).Value = DFCL_STARTADD + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + 16 * N
+                frmWordFinder.dgvOperation.Item(I, 1).Value = DFCL_STARTADD + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + 16 * N + 1
                 ' Bumping the loop variable here makes each pass fill two columns, so
                 ' ColumnCount must be even. The even column gets the base word and the odd
                 ' column the same word plus &H200.
                 I = I + 1
-                frmWordFinder.dgvOperation.Item(I, 0).Value = CDbl(&HA800) + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + &H200 + 16 * N
-                frmWordFinder.dgvOperation.Item(I, 1).Value = CDbl(&HA800) + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + &H200 + 16 * N + 1
+                frmWordFinder.dgvOperation.Item(I, 0).Value = DFCL_STARTADD + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + &H200 + 16 * N
+                frmWordFinder.dgvOperation.Item(I, 1).Value = DFCL_STARTADD + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + &H200 + 16 * N + 1
                 N = N + 1
             Else
-                frmWordFinder.dgvOperation.Item(I, 0).Value = Right("0000" & Hex(CDbl(&HA800) + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + 16 * N), 4)
-                frmWordFinder.dgvOperation.Item(I, 1).Value = Right("0000" & Hex(CDbl(&HA800) + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + 16 * N + 1), 4)
+                frmWordFinder.dgvOperation.Item(I, 0).Value = Right("0000" & Hex(DFCL_STARTADD + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + 16 * N), 4)
+                frmWordFinder.dgvOperation.Item(I, 1).Value = Right("0000" & Hex(DFCL_STARTADD + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + 16 * N + 1), 4)
                 I = I + 1
-                frmWordFinder.dgvOperation.Item(I, 0).Value = Right("0000" & Hex(CDbl(&HA800) + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + &H200 + 16 * N), 4)
-                frmWordFinder.dgvOperation.Item(I, 1).Value = Right("0000" & Hex(CDbl(&HA800) + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + &H200 + 16 * N + 1), 4)
+                frmWordFinder.dgvOperation.Item(I, 0).Value = Right("0000" & Hex(DFCL_STARTADD + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + &H200 + 16 * N), 4)
+                frmWordFinder.dgvOperation.Item(I, 1).Value = Right("0000" & Hex(DFCL_STARTADD + 1024 * (ID - 1) + 2 * (Point - 1) + 128 * (Zone - 1) + &H200 + 16 * N + 1), 4)
                 N = N + 1
             End If
         Next
@@ -412,25 +410,25 @@ Module modFunction
             If frmWordFinder.optDecDfcl.Checked = True Then
                 ' Description words start at &HA870 and move 128 words per zone, like the
                 ' operation table.
-                frmWordFinder.dgvDescription.Item(I, 0).Value = CDbl(&HA870) + I + 1024 * (ID - 1) + 128 * (Zone - 1)
+                frmWordFinder.dgvDescription.Item(I, 0).Value = DFCL_DESCRIPTIONADD + I + 1024 * (ID - 1) + 128 * (Zone - 1)
             Else
-                frmWordFinder.dgvDescription.Item(I, 0).Value = Right("0000" & Hex(CDbl(&HA870) + I + 1024 * (ID - 1) + 128 * (Zone - 1)), 4)
+                frmWordFinder.dgvDescription.Item(I, 0).Value = Right("0000" & Hex(DFCL_DESCRIPTIONADD + I + 1024 * (ID - 1) + 128 * (Zone - 1)), 4)
             End If
         Next
         If frmWordFinder.optDecDfcl.Checked = True Then
             ' The season word follows the last set-point columns (&HA8FC, &HA8FD), and the
             ' reset word takes the one after it.
-            frmWordFinder.txtSeasonDfcl.Text = CDbl(&HA8FE) + 1024 * (ID - 1)
+            frmWordFinder.txtSeasonDfcl.Text = DFCL_SEASONADD + 1024 * (ID - 1)
             frmWordFinder.lblDecHexDfcla.Text = "Dec"
         Else
-            frmWordFinder.txtSeasonDfcl.Text = Right("0000" & Hex(CDbl(&HA8FE) + 1024 * (ID - 1)), 4)
+            frmWordFinder.txtSeasonDfcl.Text = Right("0000" & Hex(DFCL_SEASONADD + 1024 * (ID - 1)), 4)
             frmWordFinder.lblDecHexDfcla.Text = "Hex"
         End If
         If frmWordFinder.optDecDfcl.Checked = True Then
-            frmWordFinder.txtResetDfcl.Text = CDbl(&HA8FE) + 1024 * (ID - 1) + 1
+            frmWordFinder.txtResetDfcl.Text = DFCL_SEASONADD + 1024 * (ID - 1) + 1
             frmWordFinder.lblDecHexDfclb.Text = "Dec"
         Else
-            frmWordFinder.txtResetDfcl.Text = Right("0000" & Hex(CDbl(&HA8FE) + 1024 * (ID - 1) + 1), 4)
+            frmWordFinder.txtResetDfcl.Text = Right("0000" & Hex(DFCL_SEASONADD + 1024 * (ID - 1) + 1), 4)
             frmWordFinder.lblDecHexDfclb.Text = "Hex"
         End If
     End Sub
