@@ -270,8 +270,8 @@ Partial Public Class frmWordFinder
 		If Not smnuFinderWord.Checked Then
 			' Assigning Text here raises TextChanged again. The nested pass sees an in-range value
 			' and runs the same checks, so the result update runs once per pass.
-			If Val(txtDecWordInputMcpxt.Text) < 1 Then
-				txtDecWordInputMcpxt.Text = 1
+			If Val(txtDecWordInputMcpxt.Text) < MCPXT_MINWORDIN Then
+				txtDecWordInputMcpxt.Text = MCPXT_MINWORDIN
 			End If
 			' Words 128, 256 and 384 are skipped by moving to the next word. The gap checks come
 			' before the upper bound, and 511 is not a gap, so the order yields the same result
@@ -286,8 +286,8 @@ Partial Public Class frmWordFinder
 				txtDecWordInputMcpxt.Text = 385
 			End If
 			' Upper limit of the input word range is 511.
-			If Val(txtDecWordInputMcpxt.Text) > 511 Then
-				txtDecWordInputMcpxt.Text = 511
+			If Val(txtDecWordInputMcpxt.Text) > MCPXT_MAXWORDIN Then
+				txtDecWordInputMcpxt.Text = MCPXT_MAXWORDIN
 			End If
 			UpdateResultInputMcpxt(Val(txtDecWordInputMcpxt.Text), 0)
 		End If
@@ -304,8 +304,8 @@ Partial Public Class frmWordFinder
 		' The minimum of 513 is applied only on leaving the field. While typing, TextChanged
 		' enforces just 1, so a value like 641 can be entered digit by digit without being forced
 		' up at the first digit. This check runs in both lookup directions.
-		If Val(txtDecWordOutputMcpxt.Text) < 513 Then
-			txtDecWordOutputMcpxt.Text = 513
+		If Val(txtDecWordOutputMcpxt.Text) < MCPXT_MINWORDOUT Then
+			txtDecWordOutputMcpxt.Text = MCPXT_MINWORDOUT
 		End If
 		' The output hex field is refreshed only here, not on every keystroke.
 		txtHexWordOutputMcpxt.Text = VB.Right("0000" & Hex(Val(txtDecWordOutputMcpxt.Text)), 4)
@@ -328,8 +328,8 @@ Partial Public Class frmWordFinder
 			If Val(txtDecWordOutputMcpxt.Text) = 896 Then
 				txtDecWordOutputMcpxt.Text = 897
 			End If
-			If Val(txtDecWordOutputMcpxt.Text) > 1023 Then
-				txtDecWordOutputMcpxt.Text = 1023
+			If Val(txtDecWordOutputMcpxt.Text) > MCPXT_MAXWORDOUT Then
+				txtDecWordOutputMcpxt.Text = MCPXT_MAXWORDOUT
 			End If
 			UpdateResultOutputMcpxt(Val(txtDecWordOutputMcpxt.Text), 0)
 		End If
@@ -345,8 +345,8 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordVirtualMcpxt_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordVirtualMcpxt.LostFocus
 		' Virtual words are held at 1153 or more once the field loses focus. While typing, the
 		' limits are 1 to 1279.
-		If Val(txtDecWordVirtualMcpxt.Text) < 1153 Then
-			txtDecWordVirtualMcpxt.Text = 1153
+		If Val(txtDecWordVirtualMcpxt.Text) < MCPXT_MINWORDV Then
+			txtDecWordVirtualMcpxt.Text = MCPXT_MINWORDV
 		End If
 	End Sub
 	Private Sub txtDecWordVirtualMcpxt_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordVirtualMcpxt.MouseDown
@@ -358,8 +358,8 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordVirtualMcpxt.Text) < 1 Then
 			txtDecWordVirtualMcpxt.Text = 1
 		End If
-		If Val(txtDecWordVirtualMcpxt.Text) > 1279 Then
-			txtDecWordVirtualMcpxt.Text = 1279
+		If Val(txtDecWordVirtualMcpxt.Text) > MCPXT_MAXWORDV Then
+			txtDecWordVirtualMcpxt.Text = MCPXT_MAXWORDV
 		End If
 		' For example, 1279 is shown as "04FF".
 		txtHexWordVirtualMcpxt.Text = VB.Right("0000" & Hex(Val(txtDecWordVirtualMcpxt.Text)), 4)
@@ -405,8 +405,8 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordRegisterMcpxt_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordRegisterMcpxt.LostFocus
 		' Register words are raised to at least 2048 on leaving the field. While typing,
 		' TextChanged allows 1 to 3071.
-		If Val(txtDecWordRegisterMcpxt.Text) < 2048 Then
-			txtDecWordRegisterMcpxt.Text = 2048
+		If Val(txtDecWordRegisterMcpxt.Text) < MCPXT_MINWORDR Then
+			txtDecWordRegisterMcpxt.Text = MCPXT_MINWORDR
 		End If
 	End Sub
 	Private Sub txtDecWordRegisterMcpxt_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordRegisterMcpxt.MouseDown
@@ -416,8 +416,8 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordRegisterMcpxt.Text) < 1 Then
 			txtDecWordRegisterMcpxt.Text = 1
 		End If
-		If Val(txtDecWordRegisterMcpxt.Text) > 3071 Then
-			txtDecWordRegisterMcpxt.Text = 3071
+		If Val(txtDecWordRegisterMcpxt.Text) > MCPXT_MAXWORDR Then
+			txtDecWordRegisterMcpxt.Text = MCPXT_MAXWORDR
 		End If
 		' For example, 3071 is shown as "0BFF".
 		txtHexWordRegisterMcpxt.Text = VB.Right("0000" & Hex(Val(txtDecWordRegisterMcpxt.Text)), 4)
@@ -438,8 +438,8 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordCounterMcpxt_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordCounterMcpxt.LostFocus
 		' Counter words are raised to at least 3072 on leaving the field. While typing,
 		' TextChanged allows 1 to 4095.
-		If Val(txtDecWordCounterMcpxt.Text) < 3072 Then
-			txtDecWordCounterMcpxt.Text = 3072
+		If Val(txtDecWordCounterMcpxt.Text) < MCPXT_MINWORDC Then
+			txtDecWordCounterMcpxt.Text = MCPXT_MINWORDC
 		End If
 	End Sub
 	Private Sub txtDecWordCounterMcpxt_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordCounterMcpxt.MouseDown
@@ -449,8 +449,8 @@ Partial Public Class frmWordFinder
 		If Val(txtDecWordCounterMcpxt.Text) < 1 Then
 			txtDecWordCounterMcpxt.Text = 1
 		End If
-		If Val(txtDecWordCounterMcpxt.Text) > 4095 Then
-			txtDecWordCounterMcpxt.Text = 4095
+		If Val(txtDecWordCounterMcpxt.Text) > MCPXT_MAXWORDC Then
+			txtDecWordCounterMcpxt.Text = MCPXT_MAXWORDC
 		End If
 		' For example, 4095 is shown as "0FFF".
 		txtHexWordCounterMcpxt.Text = VB.Right("0000" & Hex(Val(txtDecWordCounterMcpxt.Text)), 4)
@@ -471,7 +471,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtHexWordInputMcpxt_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordInputMcpxt.LostFocus
 		' The trailing "&" makes Val read the hex value as a Long. "FFFF" then gives 65535, where
 		' a 16-bit reading would give -1.
-		If Val("&H" & txtHexWordInputMcpxt.Text & "&") < 1 Then
+		If Val("&H" & txtHexWordInputMcpxt.Text & "&") < MCPXT_MINWORDIN Then
 			txtHexWordInputMcpxt.Text = "0001"
 		End If
 		' Writing the decimal field raises its TextChanged. In the word-to-address direction, that

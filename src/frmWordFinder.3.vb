@@ -29,7 +29,7 @@ Partial Public Class frmWordFinder
 				txtHexWordInputMcpxt.Text = "0181"
 			End If
 			' The upper bound is applied on every change, so typing 200 (512) shows 01FF at once.
-			If Val("&H" & txtHexWordInputMcpxt.Text & "&") > 511 Then
+			If Val("&H" & txtHexWordInputMcpxt.Text & "&") > MCPXT_MAXWORDIN Then
 				txtHexWordInputMcpxt.Text = "01FF"
 			End If
 			Call UpdateResultInputMcpxt(Val("&H" & txtHexWordInputMcpxt.Text & "&"), 0)
@@ -54,7 +54,7 @@ Partial Public Class frmWordFinder
 		' The lower bound is applied only when focus leaves. A partly typed value such as "3" is
 		' below 513 and would be replaced at once if it were checked on each change. Anything
 		' under 0201, including an empty box (Val gives 0), becomes 0201.
-		If Val("&H" & txtHexWordOutputMcpxt.Text & "&") < 513 Then txtHexWordOutputMcpxt.Text = "0201"
+		If Val("&H" & txtHexWordOutputMcpxt.Text & "&") < MCPXT_MINWORDOUT Then txtHexWordOutputMcpxt.Text = "0201"
 		' Writes the decimal form, e.g. 0201 shows 513.
 		txtDecWordOutputMcpxt.Text = Val("&H" & txtHexWordOutputMcpxt.Text & "&")
 	End Sub
@@ -78,7 +78,7 @@ Partial Public Class frmWordFinder
 			If Val("&H" & txtHexWordOutputMcpxt.Text & "&") = 896 Then
 				txtHexWordOutputMcpxt.Text = "0381"
 			End If
-			If Val("&H" & txtHexWordOutputMcpxt.Text & "&") > 1023 Then
+			If Val("&H" & txtHexWordOutputMcpxt.Text & "&") > MCPXT_MAXWORDOUT Then
 				txtHexWordOutputMcpxt.Text = "03FF"
 			End If
 			Call UpdateResultOutputMcpxt(Val("&H" & txtHexWordOutputMcpxt.Text & "&"), 0)
@@ -99,7 +99,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtHexWordVirtualMcpxt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordVirtualMcpxt.LostFocus
 		' Virtual words run from 0481 to 04FF (1153 to 1279). The low end is set on leave and the
 		' high end on every change.
-		If Val("&H" & txtHexWordVirtualMcpxt.Text & "&") < 1153 Then txtHexWordVirtualMcpxt.Text = "0481"
+		If Val("&H" & txtHexWordVirtualMcpxt.Text & "&") < MCPXT_MINWORDV Then txtHexWordVirtualMcpxt.Text = "0481"
 		txtDecWordVirtualMcpxt.Text = Val("&H" & txtHexWordVirtualMcpxt.Text & "&")
 	End Sub
 	
@@ -109,7 +109,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtHexWordVirtualMcpxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordVirtualMcpxt.TextChanged
 		If Not smnuFinderWord.Checked Then
-			If Val("&H" & txtHexWordVirtualMcpxt.Text & "&") > 1279 Then
+			If Val("&H" & txtHexWordVirtualMcpxt.Text & "&") > MCPXT_MAXWORDV Then
 				txtHexWordVirtualMcpxt.Text = "04FF"
 			End If
 			' The bit box is read as decimal, and this handler always passes 0 as the first
@@ -131,7 +131,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtHexWordRegisterMcpxt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordRegisterMcpxt.LostFocus
 		' Register words run from 0800 to 0BFF (2048 to 3071).
-		If Val("&H" & txtHexWordRegisterMcpxt.Text & "&") < 2048 Then txtHexWordRegisterMcpxt.Text = "0800"
+		If Val("&H" & txtHexWordRegisterMcpxt.Text & "&") < MCPXT_MINWORDR Then txtHexWordRegisterMcpxt.Text = "0800"
 		txtDecWordRegisterMcpxt.Text = Val("&H" & txtHexWordRegisterMcpxt.Text & "&")
 	End Sub
 	
@@ -141,7 +141,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtHexWordRegisterMcpxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordRegisterMcpxt.TextChanged
 		If Not smnuFinderWord.Checked Then
-			If Val("&H" & txtHexWordRegisterMcpxt.Text & "&") > 3071 Then
+			If Val("&H" & txtHexWordRegisterMcpxt.Text & "&") > MCPXT_MAXWORDR Then
 				txtHexWordRegisterMcpxt.Text = "0BFF"
 			End If
 			Call UpdateResultRegisterMcpxt(Val("&H" & txtHexWordRegisterMcpxt.Text & "&"))
@@ -161,7 +161,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtHexWordCounterMcpxt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordCounterMcpxt.LostFocus
 		' Counter words run from 0C00 to 0FFF (3072 to 4095).
-		If Val("&H" & txtHexWordCounterMcpxt.Text & "&") < 3072 Then txtHexWordCounterMcpxt.Text = "0C00"
+		If Val("&H" & txtHexWordCounterMcpxt.Text & "&") < MCPXT_MINWORDC Then txtHexWordCounterMcpxt.Text = "0C00"
 		txtDecWordCounterMcpxt.Text = Val("&H" & txtHexWordCounterMcpxt.Text & "&")
 	End Sub
 	
@@ -171,7 +171,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtHexWordCounterMcpxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordCounterMcpxt.TextChanged
 		If Not smnuFinderWord.Checked Then
-			If Val("&H" & txtHexWordCounterMcpxt.Text & "&") > 4095 Then
+			If Val("&H" & txtHexWordCounterMcpxt.Text & "&") > MCPXT_MAXWORDC Then
 				txtHexWordCounterMcpxt.Text = "0FFF"
 			End If
 			Call UpdateResultCounterMcpxt(Val("&H" & txtHexWordCounterMcpxt.Text & "&"))
@@ -196,7 +196,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordInputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordInputMcpplus.LostFocus
 		' While typing, the box accepts 1 to 128, but on leaving, anything under 2 becomes 2, so 1
 		' stands only until focus moves.
-		If Val(txtDecWordInputMcpplus.Text) < 2 Then txtDecWordInputMcpplus.Text = 2
+		If Val(txtDecWordInputMcpplus.Text) < MCPPLUS_MINWORDIN Then txtDecWordInputMcpplus.Text = MCPPLUS_MINWORDIN
 		' CInt rewrites the text in plain form, so "007" becomes "7" before it is mirrored to hex.
 		txtDecWordInputMcpplus.Text = CInt(Val(txtDecWordInputMcpplus.Text))
 		' Hex is padded to four digits, so 100 gives 0064. Every range on this form stays below
@@ -214,7 +214,7 @@ Partial Public Class frmWordFinder
 			' A cleared box reads as 0 and is replaced by 1 at once, so this field never stays
 			' empty.
 			If Val(txtDecWordInputMcpplus.Text) < 1 Then txtDecWordInputMcpplus.Text = 1
-			If Val(txtDecWordInputMcpplus.Text) > 128 Then txtDecWordInputMcpplus.Text = 128
+			If Val(txtDecWordInputMcpplus.Text) > MCPPLUS_MAXWORDIN Then txtDecWordInputMcpplus.Text = MCPPLUS_MAXWORDIN
 			Call UpdateResultInputMcpplus(CInt(Val(txtDecWordInputMcpplus.Text)))
 		End If
 	End Sub
@@ -234,7 +234,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordAnalogInputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordAnalogInputMcpplus.LostFocus
 		' On leave the range is 6153 to 7167 (1809 to 1BFF hex). While typing, the wider range of
 		' 1 to 7167 lets partial entries stand.
-		If Val(txtDecWordAnalogInputMcpplus.Text) < 6153 Then txtDecWordAnalogInputMcpplus.Text = 6153
+		If Val(txtDecWordAnalogInputMcpplus.Text) < MCPPLUS_MINWORDANAIN Then txtDecWordAnalogInputMcpplus.Text = MCPPLUS_MINWORDANAIN
 		' Analog words must be odd once focus leaves; an even value moves up one, e.g. 6200
 		' becomes 6201. The ceiling 7167 is odd, so this step cannot push past it.
 		If Val(txtDecWordAnalogInputMcpplus.Text) Mod 2 = 0 Then txtDecWordAnalogInputMcpplus.Text = CInt(Val(txtDecWordAnalogInputMcpplus.Text)) + 1
@@ -251,7 +251,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordAnalogInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordAnalogInputMcpplus.TextChanged
 		If Not smnuFinderWord.Checked Then
 			If Val(txtDecWordAnalogInputMcpplus.Text) < 1 Then txtDecWordAnalogInputMcpplus.Text = 1
-			If Val(txtDecWordAnalogInputMcpplus.Text) > 7167 Then txtDecWordAnalogInputMcpplus.Text = 7167
+			If Val(txtDecWordAnalogInputMcpplus.Text) > MCPPLUS_MAXWORDANAIN Then txtDecWordAnalogInputMcpplus.Text = MCPPLUS_MAXWORDANAIN
 			Call UpdateResultAnalogInputMcpplus(CInt(Val(txtDecWordAnalogInputMcpplus.Text)), 0)
 		End If
 	End Sub
@@ -270,7 +270,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtDecWordCounterInputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordCounterInputMcpplus.LostFocus
 		' Same rule as analog inputs with 5129 to 6143 (1409 to 17FF hex); e.g. 5200 becomes 5201.
-		If Val(txtDecWordCounterInputMcpplus.Text) < 5129 Then txtDecWordCounterInputMcpplus.Text = 5129
+		If Val(txtDecWordCounterInputMcpplus.Text) < MCPPLUS_MINWORDCOUNTIN Then txtDecWordCounterInputMcpplus.Text = MCPPLUS_MINWORDCOUNTIN
 		If Val(txtDecWordCounterInputMcpplus.Text) Mod 2 = 0 Then txtDecWordCounterInputMcpplus.Text = CInt(Val(txtDecWordCounterInputMcpplus.Text)) + 1
 		txtDecWordCounterInputMcpplus.Text = CInt(Val(txtDecWordCounterInputMcpplus.Text))
 		
@@ -284,7 +284,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordCounterInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordCounterInputMcpplus.TextChanged
 		If Not smnuFinderWord.Checked Then
 			If Val(txtDecWordCounterInputMcpplus.Text) < 1 Then txtDecWordCounterInputMcpplus.Text = 1
-			If Val(txtDecWordCounterInputMcpplus.Text) > 6143 Then txtDecWordCounterInputMcpplus.Text = 6143
+			If Val(txtDecWordCounterInputMcpplus.Text) > MCPPLUS_MAXWORDCOUNTIN Then txtDecWordCounterInputMcpplus.Text = MCPPLUS_MAXWORDCOUNTIN
 			Call UpdateResultCounterInputMcpplus(CInt(Val(txtDecWordCounterInputMcpplus.Text)), 0)
 		End If
 	End Sub
@@ -303,7 +303,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtDecWordOutputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordOutputMcpplus.LostFocus
 		' Typing allows 1 to 256; on leave the floor is 130 (0082).
-		If Val(txtDecWordOutputMcpplus.Text) < 130 Then txtDecWordOutputMcpplus.Text = 130
+		If Val(txtDecWordOutputMcpplus.Text) < MCPPLUS_MINWORDOUT Then txtDecWordOutputMcpplus.Text = MCPPLUS_MINWORDOUT
 		
 		txtHexWordOutputMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordOutputMcpplus.Text)), 4)
 	End Sub
@@ -315,7 +315,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordOutputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordOutputMcpplus.TextChanged
 		If Not smnuFinderWord.Checked Then
 			If Val(txtDecWordOutputMcpplus.Text) < 1 Then txtDecWordOutputMcpplus.Text = 1
-			If Val(txtDecWordOutputMcpplus.Text) > 256 Then txtDecWordOutputMcpplus.Text = 256
+			If Val(txtDecWordOutputMcpplus.Text) > MCPPLUS_MAXWORDOUT Then txtDecWordOutputMcpplus.Text = MCPPLUS_MAXWORDOUT
 			Call UpdateResultOutputMcpplus(CInt(Val(txtDecWordOutputMcpplus.Text)))
 		End If
 	End Sub
@@ -334,7 +334,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtDecWordVirtualMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordVirtualMcpplus.LostFocus
 		' On leave the floor is 514; TextChanged keeps the ceiling of 638.
-		If Val(txtDecWordVirtualMcpplus.Text) < 514 Then txtDecWordVirtualMcpplus.Text = 514
+		If Val(txtDecWordVirtualMcpplus.Text) < MCPPLUS_MINWORDV Then txtDecWordVirtualMcpplus.Text = MCPPLUS_MINWORDV
 		
 	End Sub
 	
@@ -346,7 +346,7 @@ Partial Public Class frmWordFinder
 		' Unlike the input and output boxes, this clamp and the hex mirror run even while
 		' smnuFinderWord is checked; only the result refresh is gated.
 		If Val(txtDecWordVirtualMcpplus.Text) < 1 Then txtDecWordVirtualMcpplus.Text = 1
-		If Val(txtDecWordVirtualMcpplus.Text) > 638 Then txtDecWordVirtualMcpplus.Text = 638
+		If Val(txtDecWordVirtualMcpplus.Text) > MCPPLUS_MAXWORDV Then txtDecWordVirtualMcpplus.Text = MCPPLUS_MAXWORDV
 		
 		txtHexWordVirtualMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordVirtualMcpplus.Text)), 4)
 		
@@ -406,7 +406,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtDecWordCounterMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordCounterMcpplus.LostFocus
 		' The floor of 1281 is set on leave; TextChanged applies the ceiling of 1792 on every
 		' change.
-		If Val(txtDecWordCounterMcpplus.Text) < 1281 Then txtDecWordCounterMcpplus.Text = 1281
+		If Val(txtDecWordCounterMcpplus.Text) < MCPPLUS_MINWORDC Then txtDecWordCounterMcpplus.Text = MCPPLUS_MINWORDC
 		
 	End Sub
 	
@@ -416,7 +416,7 @@ Partial Public Class frmWordFinder
 	
 	Private Sub txtDecWordCounterMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDecWordCounterMcpplus.TextChanged
 		If Val(txtDecWordCounterMcpplus.Text) < 1 Then txtDecWordCounterMcpplus.Text = 1
-		If Val(txtDecWordCounterMcpplus.Text) > 1792 Then txtDecWordCounterMcpplus.Text = 1792
+		If Val(txtDecWordCounterMcpplus.Text) > MCPPLUS_MAXWORDC Then txtDecWordCounterMcpplus.Text = MCPPLUS_MAXWORDC
 		
 		txtHexWordCounterMcpplus.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordCounterMcpplus.Text)), 4)
 		
@@ -441,7 +441,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtHexWordInputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordInputMcpplus.LostFocus
 		' The floor of 0002 is set on leave. Writing the decimal box runs its TextChanged clamps
 		' and refreshes the result.
-		If Val("&H" & txtHexWordInputMcpplus.Text & "&") < 2 Then txtHexWordInputMcpplus.Text = "0002"
+		If Val("&H" & txtHexWordInputMcpplus.Text & "&") < MCPPLUS_MINWORDIN Then txtHexWordInputMcpplus.Text = "0002"
 		txtDecWordInputMcpplus.Text = Val("&H" & txtHexWordInputMcpplus.Text & "&")
 	End Sub
 	
@@ -452,7 +452,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtHexWordInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordInputMcpplus.TextChanged
 		If Not smnuFinderWord.Checked Then
 			' 128 is 80 hex, so 0080 is the largest input word.
-			If Val("&H" & txtHexWordInputMcpplus.Text & "&") > 128 Then
+			If Val("&H" & txtHexWordInputMcpplus.Text & "&") > MCPPLUS_MAXWORDIN Then
 				txtHexWordInputMcpplus.Text = "0080"
 			End If
 			Call UpdateResultInputMcpplus(Val("&H" & txtHexWordInputMcpplus.Text & "&"))
@@ -471,7 +471,7 @@ Partial Public Class frmWordFinder
 	End Sub
 	
 	Private Sub txtHexWordAnalogInputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordAnalogInputMcpplus.LostFocus
-		If Val("&H" & txtHexWordAnalogInputMcpplus.Text & "&") < 6153 Then txtHexWordAnalogInputMcpplus.Text = "1809"
+		If Val("&H" & txtHexWordAnalogInputMcpplus.Text & "&") < MCPPLUS_MINWORDANAIN Then txtHexWordAnalogInputMcpplus.Text = "1809"
 		txtDecWordAnalogInputMcpplus.Text = Val("&H" & txtHexWordAnalogInputMcpplus.Text & "&")
 	End Sub
 	
@@ -482,7 +482,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtHexWordAnalogInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordAnalogInputMcpplus.TextChanged
 		If Not smnuFinderWord.Checked Then
 			' 1BFF is 7167, the same ceiling the decimal box uses.
-			If Val("&H" & txtHexWordAnalogInputMcpplus.Text & "&") > 7167 Then
+			If Val("&H" & txtHexWordAnalogInputMcpplus.Text & "&") > MCPPLUS_MAXWORDANAIN Then
 				txtHexWordAnalogInputMcpplus.Text = "1BFF"
 			End If
 			Call UpdateResultAnalogInputMcpplus(Val("&H" & txtHexWordAnalogInputMcpplus.Text & "&"), 0)
@@ -501,7 +501,7 @@ Partial Public Class frmWordFinder
 	End Sub
 	
 	Private Sub txtHexWordCounterInputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordCounterInputMcpplus.LostFocus
-		If Val("&H" & txtHexWordCounterInputMcpplus.Text & "&") < 5129 Then txtHexWordCounterInputMcpplus.Text = "1409"
+		If Val("&H" & txtHexWordCounterInputMcpplus.Text & "&") < MCPPLUS_MINWORDCOUNTIN Then txtHexWordCounterInputMcpplus.Text = "1409"
 		txtDecWordCounterInputMcpplus.Text = Val("&H" & txtHexWordCounterInputMcpplus.Text & "&")
 	End Sub
 	
@@ -512,7 +512,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtHexWordCounterInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordCounterInputMcpplus.TextChanged
 		If Not smnuFinderWord.Checked Then
 			' 17FF is 6143, the same ceiling the decimal box uses.
-			If Val("&H" & txtHexWordCounterInputMcpplus.Text & "&") > 6143 Then
+			If Val("&H" & txtHexWordCounterInputMcpplus.Text & "&") > MCPPLUS_MAXWORDCOUNTIN Then
 				txtHexWordCounterInputMcpplus.Text = "17FF"
 			End If
 			Call UpdateResultCounterInputMcpplus(Val("&H" & txtHexWordCounterInputMcpplus.Text & "&"), 0)
@@ -531,7 +531,7 @@ Partial Public Class frmWordFinder
 	End Sub
 	
 	Private Sub txtHexWordOutputMcpplus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordOutputMcpplus.LostFocus
-		If Val("&H" & txtHexWordOutputMcpplus.Text & "&") < 130 Then txtHexWordOutputMcpplus.Text = "0082"
+		If Val("&H" & txtHexWordOutputMcpplus.Text & "&") < MCPPLUS_MINWORDOUT Then txtHexWordOutputMcpplus.Text = "0082"
 		txtDecWordOutputMcpplus.Text = Val("&H" & txtHexWordOutputMcpplus.Text & "&")
 	End Sub
 	
@@ -542,7 +542,7 @@ Partial Public Class frmWordFinder
 	Private Sub txtHexWordOutputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHexWordOutputMcpplus.TextChanged
 		If Not smnuFinderWord.Checked Then
 			' 0100 is 256, the same ceiling the decimal box uses.
-			If Val("&H" & txtHexWordOutputMcpplus.Text & "&") > 256 Then
+			If Val("&H" & txtHexWordOutputMcpplus.Text & "&") > MCPPLUS_MAXWORDOUT Then
 				txtHexWordOutputMcpplus.Text = "0100"
 			End If
 			Call UpdateResultOutputMcpplus(Val("&H" & txtHexWordOutputMcpplus.Text & "&"))

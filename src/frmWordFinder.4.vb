@@ -22,7 +22,7 @@ Partial Public Class frmWordFinder
     Private Sub txtHexWordVirtualMcpplus_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordVirtualMcpplus.LostFocus
         ' words addresses Mcpplus
         '------------------------------------------
-        If Val("&H" & txtHexWordVirtualMcpplus.Text & "&") < &H202 Then txtHexWordVirtualMcpplus.Text = "0202"
+        If Val("&H" & txtHexWordVirtualMcpplus.Text & "&") < MCPPLUS_MINWORDV Then txtHexWordVirtualMcpplus.Text = "0202"
         '------------------------------------------
         txtDecWordVirtualMcpplus.Text = "" & Val("&H" & txtHexWordVirtualMcpplus.Text & "&")
         '------------------------------------------
@@ -45,7 +45,7 @@ Partial Public Class frmWordFinder
         If smnuFinderWord.Checked = True Then Exit Sub
         '------------------------------------------
         ' words addresses Mcpplus
-        If Val("&H" & txtHexWordVirtualMcpplus.Text & "&") > &H27E Then txtHexWordVirtualMcpplus.Text = "027E"
+        If Val("&H" & txtHexWordVirtualMcpplus.Text & "&") > MCPPLUS_MAXWORDV Then txtHexWordVirtualMcpplus.Text = "027E"
         '------------------------------------------
         Call UpdateResultVirtualMcpplus(0, CInt(Val("&H" & txtHexWordVirtualMcpplus.Text & "&")), CInt(Val("&H" & txtBitVirtualMcpplus.Text & "&")))
         '------------------------------------------
@@ -74,7 +74,7 @@ Partial Public Class frmWordFinder
     Private Sub txtHexWordCounterMcpplus_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordCounterMcpplus.LostFocus
         ' words contacts counter Mcpplus
         '------------------------------------------
-        If Val("&H" & txtHexWordCounterMcpplus.Text & "&") < &H501 Then txtHexWordCounterMcpplus.Text = "0501"
+        If Val("&H" & txtHexWordCounterMcpplus.Text & "&") < MCPPLUS_MINWORDC Then txtHexWordCounterMcpplus.Text = "0501"
         '------------------------------------------
         txtDecWordCounterMcpplus.Text = "" & Val("&H" & txtHexWordCounterMcpplus.Text & "&")
         '------------------------------------------
@@ -92,7 +92,7 @@ Partial Public Class frmWordFinder
         ' words contacts counter Mcpplus 
         If (chkCounterMcpplus.Checked = False) Then
             ' Unchecked: 0700 hex (1792) is the highest counter word.
-            If Val("&H" & txtHexWordCounterMcpplus.Text & "&") > &H700 Then txtHexWordCounterMcpplus.Text = "0700"
+            If Val("&H" & txtHexWordCounterMcpplus.Text & "&") > MCPPLUS_MAXWORDC Then txtHexWordCounterMcpplus.Text = "0700"
         Else
             ' Checked: one word lower, 06FF hex (1791).
             If Val("&H" & txtHexWordCounterMcpplus.Text & "&") > &H6FF Then txtHexWordCounterMcpplus.Text = "06FF"
@@ -148,9 +148,9 @@ Partial Public Class frmWordFinder
         If smnuFinderWord.Checked = True Then Exit Sub
         '------------------------------------------
         ' word input Dfcp
-        If Val(txtDecWordInputDfcp.Text) < 1 Then txtDecWordInputDfcp.Text = "1"
+        If Val(txtDecWordInputDfcp.Text) < DFCP_MINWORDIN Then txtDecWordInputDfcp.Text = "1"
         '------------------------------------------
-        If Val(txtDecWordInputDfcp.Text) > 255 Then txtDecWordInputDfcp.Text = "255"
+        If Val(txtDecWordInputDfcp.Text) > DFCP_MAXWORDIN Then txtDecWordInputDfcp.Text = "255"
         '------------------------------------------
         ' update result  
         Call UpdateResultInputDfcp(CInt(Val(txtDecWordInputDfcp.Text)))
@@ -174,7 +174,7 @@ Partial Public Class frmWordFinder
     ''' </summary>
     Private Sub txtDecWordOutputDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordOutputDfcp.LostFocus
         ' word output Dfcp
-        If Val(txtDecWordOutputDfcp.Text) < 513 Then txtDecWordOutputDfcp.Text = "513"
+        If Val(txtDecWordOutputDfcp.Text) < DFCP_MINWORDOUT Then txtDecWordOutputDfcp.Text = "513"
         '-------------------------------------------------------------------------
         ' convert hex
         txtHexWordOutputDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordOutputDfcp.Text)), 4)
@@ -193,7 +193,7 @@ Partial Public Class frmWordFinder
         ' word output Dfcp
         If Val(txtDecWordOutputDfcp.Text) < 1 Then txtDecWordOutputDfcp.Text = "1"
         '------------------------------------------
-        If Val(txtDecWordOutputDfcp.Text) > 767 Then txtDecWordOutputDfcp.Text = "767"
+        If Val(txtDecWordOutputDfcp.Text) > DFCP_MAXWORDOUT Then txtDecWordOutputDfcp.Text = "767"
         '------------------------------------------
         Call UpdateResultOutputDfcp(CInt(Val(txtDecWordOutputDfcp.Text)))
         '------------------------------------------
@@ -215,7 +215,7 @@ Partial Public Class frmWordFinder
     ''' </summary>
     Private Sub txtDecWordVirtualDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordVirtualDfcp.LostFocus
         ' words virtual Dfcp
-        If Val(txtDecWordVirtualDfcp.Text) < 1153 Then txtDecWordVirtualDfcp.Text = "1153"
+        If Val(txtDecWordVirtualDfcp.Text) < DFCP_MINWORDV Then txtDecWordVirtualDfcp.Text = "1153"
     End Sub
     Private Sub txtDecWordVirtualDfcp_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordVirtualDfcp.MouseDown
         txtDecWordVirtualDfcp.SelectAll()
@@ -229,7 +229,7 @@ Partial Public Class frmWordFinder
     Private Sub txtDecWordVirtualDfcp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordVirtualDfcp.TextChanged
         ' words virtual Dfcp
         If Val(txtDecWordVirtualDfcp.Text) < 1 Then txtDecWordVirtualDfcp.Text = "1"
-        If Val(txtDecWordVirtualDfcp.Text) > 1279 Then txtDecWordVirtualDfcp.Text = "1279"
+        If Val(txtDecWordVirtualDfcp.Text) > DFCP_MAXWORDV Then txtDecWordVirtualDfcp.Text = "1279"
         '------------------------------------------
         txtHexWordVirtualDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordVirtualDfcp.Text)), 4)
         '------------------------------------------
@@ -292,7 +292,7 @@ Partial Public Class frmWordFinder
     ''' </summary>
     Private Sub txtDecWordRegisterDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordRegisterDfcp.LostFocus
         ' words register Dfcp
-        If Val(txtDecWordRegisterDfcp.Text) < 2048 Then txtDecWordRegisterDfcp.Text = "2048"
+        If Val(txtDecWordRegisterDfcp.Text) < DFCP_MINWORDR Then txtDecWordRegisterDfcp.Text = "2048"
     End Sub
     Private Sub txtDecWordRegisterDfcp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordRegisterDfcp.MouseDown
         txtDecWordRegisterDfcp.SelectAll()
@@ -303,7 +303,7 @@ Partial Public Class frmWordFinder
     Private Sub txtDecWordRegisterDfcp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordRegisterDfcp.TextChanged
         ' words register Dfcp
         If Val(txtDecWordRegisterDfcp.Text) < 1 Then txtDecWordRegisterDfcp.Text = "1"
-        If Val(txtDecWordRegisterDfcp.Text) > 3071 Then txtDecWordRegisterDfcp.Text = "3071"
+        If Val(txtDecWordRegisterDfcp.Text) > DFCP_MAXWORDR Then txtDecWordRegisterDfcp.Text = "3071"
         '------------------------------------------
         txtHexWordRegisterDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordRegisterDfcp.Text)), 4)
         '------------------------------------------
@@ -330,7 +330,7 @@ Partial Public Class frmWordFinder
     ''' </summary>
     Private Sub txtDecWordCounterDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordCounterDfcp.LostFocus
         ' words counter Dfcp
-        If Val(txtDecWordCounterDfcp.Text) < 3072 Then txtDecWordCounterDfcp.Text = "3072"
+        If Val(txtDecWordCounterDfcp.Text) < DFCP_MINWORDC Then txtDecWordCounterDfcp.Text = "3072"
     End Sub
     Private Sub txtDecWordCounterDfcp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDecWordCounterDfcp.MouseDown
         txtDecWordCounterDfcp.SelectAll()
@@ -341,7 +341,7 @@ Partial Public Class frmWordFinder
     Private Sub txtDecWordCounterDfcp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordCounterDfcp.TextChanged
         ' words counter Dfcp
         If Val(txtDecWordCounterDfcp.Text) < 1 Then txtDecWordCounterDfcp.Text = "1"
-        If Val(txtDecWordCounterDfcp.Text) > 4095 Then txtDecWordCounterDfcp.Text = "4095"
+        If Val(txtDecWordCounterDfcp.Text) > DFCP_MAXWORDC Then txtDecWordCounterDfcp.Text = "4095"
         '------------------------------------------
         txtHexWordCounterDfcp.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordCounterDfcp.Text)), 4)
         '------------------------------------------
@@ -373,7 +373,7 @@ Partial Public Class frmWordFinder
     Private Sub txtHexWordInputDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordInputDfcp.LostFocus
         ' word input Dfcp
         '------------------------------------------
-        If Val("&H" & txtHexWordInputDfcp.Text & "&") < 1 Then txtHexWordInputDfcp.Text = "0001"
+        If Val("&H" & txtHexWordInputDfcp.Text & "&") < DFCP_MINWORDIN Then txtHexWordInputDfcp.Text = "0001"
         '------------------------------------------
         txtDecWordInputDfcp.Text = "" & Val("&H" & txtHexWordInputDfcp.Text & "&")
         '------------------------------------------
@@ -389,7 +389,7 @@ Partial Public Class frmWordFinder
         If smnuFinderWord.Checked = True Then Exit Sub
         '------------------------------------------
         ' word input Dfcp 
-        If Val("&H" & txtHexWordInputDfcp.Text & "&") > &HFF Then txtHexWordInputDfcp.Text = "00FF"
+        If Val("&H" & txtHexWordInputDfcp.Text & "&") > DFCP_MAXWORDIN Then txtHexWordInputDfcp.Text = "00FF"
         '------------------------------------------
         Call UpdateResultInputDfcp(CInt(Val("&H" & txtHexWordInputDfcp.Text & "&")))
         '------------------------------------------
@@ -413,7 +413,7 @@ Partial Public Class frmWordFinder
     Private Sub txtHexWordOutputDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordOutputDfcp.LostFocus
         ' word output Dfcp
         '------------------------------------------
-        If Val("&H" & txtHexWordOutputDfcp.Text & "&") < &H201 Then txtHexWordOutputDfcp.Text = "0201"
+        If Val("&H" & txtHexWordOutputDfcp.Text & "&") < DFCP_MINWORDOUT Then txtHexWordOutputDfcp.Text = "0201"
         '------------------------------------------
         txtDecWordOutputDfcp.Text = "" & Val("&H" & txtHexWordOutputDfcp.Text & "&")
         '------------------------------------------
@@ -429,7 +429,7 @@ Partial Public Class frmWordFinder
         If smnuFinderWord.Checked = True Then Exit Sub
         '------------------------------------------
         ' word output Dfcp
-        If Val("&H" & txtHexWordOutputDfcp.Text & "&") > &H2FF Then txtHexWordOutputDfcp.Text = "02FF"
+        If Val("&H" & txtHexWordOutputDfcp.Text & "&") > DFCP_MAXWORDOUT Then txtHexWordOutputDfcp.Text = "02FF"
         '------------------------------------------
         Call UpdateResultOutputDfcp(CInt(Val("&H" & txtHexWordOutputDfcp.Text & "&")))
         '------------------------------------------
@@ -453,7 +453,7 @@ Partial Public Class frmWordFinder
     ''' </summary>
     Private Sub txtHexWordVirtualDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordVirtualDfcp.LostFocus
         ' words resultat Dfcp
-        If Val("&H" & txtHexWordVirtualDfcp.Text & "&") < &H481 Then txtHexWordVirtualDfcp.Text = "0481"
+        If Val("&H" & txtHexWordVirtualDfcp.Text & "&") < DFCP_MINWORDV Then txtHexWordVirtualDfcp.Text = "0481"
         txtDecWordVirtualDfcp.Text = "" & Val("&H" & txtHexWordVirtualDfcp.Text & "&")
     End Sub
     Private Sub txtHexWordVirtualDfcp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtHexWordVirtualDfcp.MouseDown
@@ -467,7 +467,7 @@ Partial Public Class frmWordFinder
         If smnuFinderWord.Checked = True Then Exit Sub
         '------------------------------------------
         ' words resultat Dfcp
-        If Val("&H" & txtHexWordVirtualDfcp.Text & "&") > &H4FF Then txtHexWordVirtualDfcp.Text = "04FF"
+        If Val("&H" & txtHexWordVirtualDfcp.Text & "&") > DFCP_MAXWORDV Then txtHexWordVirtualDfcp.Text = "04FF"
         '------------------------------------------
         Call UpdateResultVirtualDfcp(0, CInt(Val("&H" & txtHexWordVirtualDfcp.Text & "&")), CInt(Val(txtBitVirtualDfcp.Text)))
         '------------------------------------------
@@ -490,7 +490,7 @@ Partial Public Class frmWordFinder
     ''' </summary>
     Private Sub txtHexWordRegisterDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordRegisterDfcp.LostFocus
         ' words register Dfcp
-        If Val("&H" & txtHexWordRegisterDfcp.Text & "&") < &H800 Then txtHexWordRegisterDfcp.Text = "0800"
+        If Val("&H" & txtHexWordRegisterDfcp.Text & "&") < DFCP_MINWORDR Then txtHexWordRegisterDfcp.Text = "0800"
         txtDecWordRegisterDfcp.Text = "" & Val("&H" & txtHexWordRegisterDfcp.Text & "&")
     End Sub
     Private Sub txtHexWordRegisterDfcp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtHexWordRegisterDfcp.MouseDown
@@ -504,7 +504,7 @@ Partial Public Class frmWordFinder
         If smnuFinderWord.Checked = True Then Exit Sub
         '------------------------------------------
         ' words register Dfcp
-        If Val("&H" & txtHexWordRegisterDfcp.Text & "&") > &HBFF Then txtHexWordRegisterDfcp.Text = "0BFF"
+        If Val("&H" & txtHexWordRegisterDfcp.Text & "&") > DFCP_MAXWORDR Then txtHexWordRegisterDfcp.Text = "0BFF"
         '------------------------------------------
         Call UpdateResultRegisterDfcp(CInt(Val("&H" & txtHexWordRegisterDfcp.Text & "&")))
         '------------------------------------------
@@ -527,7 +527,7 @@ Partial Public Class frmWordFinder
     ''' </summary>
     Private Sub txtHexWordCounterDfcp_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordCounterDfcp.LostFocus
         ' words counter Dfcp
-        If Val("&H" & txtHexWordCounterDfcp.Text & "&") < &HC00 Then txtHexWordCounterDfcp.Text = "0C00"
+        If Val("&H" & txtHexWordCounterDfcp.Text & "&") < DFCP_MINWORDC Then txtHexWordCounterDfcp.Text = "0C00"
         txtDecWordCounterDfcp.Text = "" & Val("&H" & txtHexWordCounterDfcp.Text & "&")
     End Sub
     Private Sub txtHexWordCounterDfcp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtHexWordCounterDfcp.MouseDown
@@ -541,7 +541,7 @@ Partial Public Class frmWordFinder
         If smnuFinderWord.Checked = True Then Exit Sub
         '------------------------------------------
         ' words counter Dfcp
-        If Val("&H" & txtHexWordCounterDfcp.Text & "&") > &HFFF Then txtHexWordCounterDfcp.Text = "0FFF"
+        If Val("&H" & txtHexWordCounterDfcp.Text & "&") > DFCP_MAXWORDC Then txtHexWordCounterDfcp.Text = "0FFF"
         '------------------------------------------
         Call UpdateResultCounterDfcp(CInt(Val("&H" & txtHexWordCounterDfcp.Text & "&")))
         '------------------------------------------
@@ -567,7 +567,7 @@ Partial Public Class frmWordFinder
     Private Sub txtDecWordInputDfts_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordInputDfts.LostFocus
 
         ' word input Dfts
-        If Val(txtDecWordInputDfts.Text) < 2 Then txtDecWordInputDfts.Text = "2"
+        If Val(txtDecWordInputDfts.Text) < DFTS_MINWORDIN Then txtDecWordInputDfts.Text = "2"
 
         ' word input Dfts
         txtDecWordInputDfts.Text = "" & CInt(Val(txtDecWordInputDfts.Text))
@@ -591,7 +591,7 @@ Partial Public Class frmWordFinder
         ' word input Dfts
         If Val(txtDecWordInputDfts.Text) < 1 Then txtDecWordInputDfts.Text = "1"
         '------------------------------------------
-        If Val(txtDecWordInputDfts.Text) > 256 Then txtDecWordInputDfts.Text = "256"
+        If Val(txtDecWordInputDfts.Text) > DFTS_MAXWORDIN Then txtDecWordInputDfts.Text = "256"
         '------------------------------------------
         ' update result  
         Call UpdateResultInputDfts(CInt(Val(txtDecWordInputDfts.Text)))
@@ -613,7 +613,7 @@ Partial Public Class frmWordFinder
     ''' </summary>
     Private Sub txtDecWordOutputDfts_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDecWordOutputDfts.LostFocus
         ' word output Dfts
-        If Val(txtDecWordOutputDfts.Text) < 258 Then txtDecWordOutputDfts.Text = "258"
+        If Val(txtDecWordOutputDfts.Text) < DFTS_MINWORDOUT Then txtDecWordOutputDfts.Text = "258"
         '-------------------------------------------------------------------------
         ' convert hex
         txtHexWordOutputDfts.Text = Microsoft.VisualBasic.Right("0000" & Hex(Val(txtDecWordOutputDfts.Text)), 4)
@@ -632,7 +632,7 @@ Partial Public Class frmWordFinder
         ' word output Dfts
         If Val(txtDecWordOutputDfts.Text) < 1 Then txtDecWordOutputDfts.Text = "1"
         '------------------------------------------
-        If Val(txtDecWordOutputDfts.Text) > 512 Then txtDecWordOutputDfts.Text = "512"
+        If Val(txtDecWordOutputDfts.Text) > DFTS_MAXWORDOUT Then txtDecWordOutputDfts.Text = "512"
         '------------------------------------------
         Call UpdateResultOutputDfts(CInt(Val(txtDecWordOutputDfts.Text)))
         '------------------------------------------
@@ -654,7 +654,7 @@ Partial Public Class frmWordFinder
     Private Sub txtHexWordInputDfts_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordInputDfts.LostFocus
         ' word input Dfts
         '------------------------------------------
-        If Val("&H" & txtHexWordInputDfts.Text & "&") < 2 Then txtHexWordInputDfts.Text = "0002"
+        If Val("&H" & txtHexWordInputDfts.Text & "&") < DFTS_MINWORDIN Then txtHexWordInputDfts.Text = "0002"
         '------------------------------------------
         txtDecWordInputDfts.Text = "" & Val("&H" & txtHexWordInputDfts.Text & "&")
         '------------------------------------------
@@ -669,7 +669,7 @@ Partial Public Class frmWordFinder
         '------------------------------------------
         If smnuFinderWord.Checked = True Then Exit Sub
         ' word input Dfts
-        If Val("&H" & txtHexWordInputDfts.Text & "&") > &H100 Then txtHexWordInputDfts.Text = "0100"
+        If Val("&H" & txtHexWordInputDfts.Text & "&") > DFTS_MAXWORDIN Then txtHexWordInputDfts.Text = "0100"
         Call UpdateResultInputDfts(CInt(Val("&H" & txtHexWordInputDfts.Text & "&")))
     End Sub
     Private Sub txtHexWordOutputDfts_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordOutputDfts.Enter
@@ -688,7 +688,7 @@ Partial Public Class frmWordFinder
     Private Sub txtHexWordOutputDfts_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHexWordOutputDfts.LostFocus
         ' word output Dfts
         '------------------------------------------
-        If Val("&H" & txtHexWordOutputDfts.Text & "&") < &H102 Then txtHexWordOutputDfts.Text = "0102"
+        If Val("&H" & txtHexWordOutputDfts.Text & "&") < DFTS_MINWORDOUT Then txtHexWordOutputDfts.Text = "0102"
         '------------------------------------------
         txtDecWordOutputDfts.Text = "" & Val("&H" & txtHexWordOutputDfts.Text & "&")
         '------------------------------------------
@@ -705,7 +705,7 @@ Partial Public Class frmWordFinder
         '------------------------------------------
         ' word output Dfts
         '------------------------------------------
-        If Val("&H" & txtHexWordOutputDfts.Text & "&") > &H200 Then txtHexWordOutputDfts.Text = "0200"
+        If Val("&H" & txtHexWordOutputDfts.Text & "&") > DFTS_MAXWORDOUT Then txtHexWordOutputDfts.Text = "0200"
         '------------------------------------------
         Call UpdateResultOutputDfts(CInt(Val("&H" & txtHexWordOutputDfts.Text & "&")))
         '------------------------------------------

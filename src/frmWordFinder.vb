@@ -108,9 +108,9 @@ Partial Public Class frmWordFinder
         ' back at once. Setting Text inside this handler raises TextChanged again. The written
         ' value is in range, so the nested call stops after one pass. For example, "200" becomes
         ' "127".
-        If Val(txtInputMcpxt.Text) < 1 Then txtInputMcpxt.Text = 1
-        If Val(txtInputMcpxt.Text) > 127 _
-        Then txtInputMcpxt.Text = 127
+        If Val(txtInputMcpxt.Text) < MCPXT_MINADD Then txtInputMcpxt.Text = MCPXT_MINADD
+        If Val(txtInputMcpxt.Text) > MCPXT_MAXADD _
+        Then txtInputMcpxt.Text = MCPXT_MAXADD
 
         ' Text set while the form is being built raises this event before the form has a window
         ' handle, so the update waits until the handle exists.
@@ -139,8 +139,8 @@ Partial Public Class frmWordFinder
         If Not smnuFinderWord.Checked Then Exit Sub
         ' Channels run 1 to 4. The update reads the card number from txtInputMcpxt at call time,
         ' so editing either box recomputes the same result.
-        If Val(txtChannelInputMcpxt.Text) < 1 Then txtChannelInputMcpxt.Text = 1
-        If Val(txtChannelInputMcpxt.Text) > 4 Then txtChannelInputMcpxt.Text = 4
+        If Val(txtChannelInputMcpxt.Text) < MCPXT_MINCH Then txtChannelInputMcpxt.Text = MCPXT_MINCH
+        If Val(txtChannelInputMcpxt.Text) > MCPXT_MAXCH Then txtChannelInputMcpxt.Text = MCPXT_MAXCH
 
         If Me.IsHandleCreated Then
             ' This passes both boxes' current text, so the result always reflects the latest card
@@ -170,9 +170,9 @@ Partial Public Class frmWordFinder
     Private Sub txtOutputMcpxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtOutputMcpxt.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtOutputMcpxt.Text) < 1 Then txtOutputMcpxt.Text = 1
-        If Val(txtOutputMcpxt.Text) > 127 _
-        Then txtOutputMcpxt.Text = 127
+        If Val(txtOutputMcpxt.Text) < MCPXT_MINADD Then txtOutputMcpxt.Text = MCPXT_MINADD
+        If Val(txtOutputMcpxt.Text) > MCPXT_MAXADD _
+        Then txtOutputMcpxt.Text = MCPXT_MAXADD
 
         If Me.IsHandleCreated Then
             Call UpdateResultOutputMcpxt(Val(txtOutputMcpxt.Text), Val(txtChannelOutputMcpxt.Text))
@@ -195,8 +195,8 @@ Partial Public Class frmWordFinder
     Private Sub txtChannelOutputMcpxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtChannelOutputMcpxt.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtChannelOutputMcpxt.Text) < 1 Then txtChannelOutputMcpxt.Text = 1
-        If Val(txtChannelOutputMcpxt.Text) > 4 Then txtChannelOutputMcpxt.Text = 4
+        If Val(txtChannelOutputMcpxt.Text) < MCPXT_MINCH Then txtChannelOutputMcpxt.Text = MCPXT_MINCH
+        If Val(txtChannelOutputMcpxt.Text) > MCPXT_MAXCH Then txtChannelOutputMcpxt.Text = MCPXT_MAXCH
 
         If Me.IsHandleCreated Then
             Call UpdateResultOutputMcpxt(Val(txtOutputMcpxt.Text), Val(txtChannelOutputMcpxt.Text))
@@ -219,9 +219,9 @@ Partial Public Class frmWordFinder
     Private Sub txtVirtualMcpxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtVirtualMcpxt.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtVirtualMcpxt.Text) < 1 Then txtVirtualMcpxt.Text = 1
+        If Val(txtVirtualMcpxt.Text) < MCPXT_MINV Then txtVirtualMcpxt.Text = MCPXT_MINV
         ' Virtual points run 1 to 2032, a much wider range than the 1 to 127 of cards.
-        If Val(txtVirtualMcpxt.Text) > 2032 Then txtVirtualMcpxt.Text = 2032
+        If Val(txtVirtualMcpxt.Text) > MCPXT_MAXV Then txtVirtualMcpxt.Text = MCPXT_MAXV
 
         If Me.IsHandleCreated Then
             ' Every caller, including the tab click handler, passes 0 for the two trailing
@@ -248,10 +248,10 @@ Partial Public Class frmWordFinder
         If Not smnuFinderWord.Checked Then Exit Sub
         ' Registers start at 0, unlike inputs and channels, so an empty or zero box becomes "0"
         ' here rather than "1". The upper bound is 1023.
-        If Val(txtRegisterMcpxt.Text) <= 0 Then txtRegisterMcpxt.Text = 0
+        If Val(txtRegisterMcpxt.Text) <= MCPXT_MINR Then txtRegisterMcpxt.Text = MCPXT_MINR
         ' The lower clamp runs first, so text that is both empty and then checked against 1023 is
         ' already "0" and passes.
-        If Val(txtRegisterMcpxt.Text) > 1023 Then txtRegisterMcpxt.Text = 1023
+        If Val(txtRegisterMcpxt.Text) > MCPXT_MAXR Then txtRegisterMcpxt.Text = MCPXT_MAXR
 
         If Me.IsHandleCreated Then
             Call UpdateResultRegisterMcpxt(Val(txtRegisterMcpxt.Text))
@@ -275,8 +275,8 @@ Partial Public Class frmWordFinder
     Handles txtCounterMcpxt.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
         ' Counters use the same 0 to 1023 range as registers, so empty text becomes "0".
-        If Val(txtCounterMcpxt.Text) <= 0 Then txtCounterMcpxt.Text = 0
-        If Val(txtCounterMcpxt.Text) > 1023 Then txtCounterMcpxt.Text = 1023
+        If Val(txtCounterMcpxt.Text) <= MCPXT_MINC Then txtCounterMcpxt.Text = MCPXT_MINC
+        If Val(txtCounterMcpxt.Text) > MCPXT_MAXC Then txtCounterMcpxt.Text = MCPXT_MAXC
 
         If Me.IsHandleCreated Then
             Call UpdateResultCounterMcpxt(Val(txtCounterMcpxt.Text))
@@ -303,9 +303,9 @@ Partial Public Class frmWordFinder
     Private Sub txtInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtInputMcpplus.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtInputMcpplus.Text) < 1 Then txtInputMcpplus.Text = 1
-        If Val(txtInputMcpplus.Text) > 127 _
-        Then txtInputMcpplus.Text = 127
+        If Val(txtInputMcpplus.Text) < MCPPLUS_MINADD Then txtInputMcpplus.Text = MCPPLUS_MINADD
+        If Val(txtInputMcpplus.Text) > MCPPLUS_MAXADD _
+        Then txtInputMcpplus.Text = MCPPLUS_MAXADD
 
         If Me.IsHandleCreated Then
             Call UpdateResultInputMcpplus(Val(txtInputMcpplus.Text))
@@ -328,11 +328,11 @@ Partial Public Class frmWordFinder
     Private Sub txtAnalogInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtAnalogInputMcpplus.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtAnalogInputMcpplus.Text) < 1 Then txtAnalogInputMcpplus.Text = 1
+        If Val(txtAnalogInputMcpplus.Text) < MCPPLUS_MINADD Then txtAnalogInputMcpplus.Text = MCPPLUS_MINADD
         ' Analog input cards share the 1 to 127 range of plain inputs. Their channel comes from a
         ' separate box limited to 1 to 4.
-        If Val(txtAnalogInputMcpplus.Text) > 127 _
-        Then txtAnalogInputMcpplus.Text = 127
+        If Val(txtAnalogInputMcpplus.Text) > MCPPLUS_MAXADD _
+        Then txtAnalogInputMcpplus.Text = MCPPLUS_MAXADD
 
         If Me.IsHandleCreated Then
             Call UpdateResultAnalogInputMcpplus(Val(txtAnalogInputMcpplus.Text), Val(txtChannelAnalogInputMcpplus.Text))
@@ -355,8 +355,8 @@ Partial Public Class frmWordFinder
     Private Sub txtChannelAnalogInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtChannelAnalogInputMcpplus.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtChannelAnalogInputMcpplus.Text) < 1 Then txtChannelAnalogInputMcpplus.Text = 1
-        If Val(txtChannelAnalogInputMcpplus.Text) > 4 Then txtChannelAnalogInputMcpplus.Text = 4
+        If Val(txtChannelAnalogInputMcpplus.Text) < MCPPLUS_MINCH Then txtChannelAnalogInputMcpplus.Text = MCPPLUS_MINCH
+        If Val(txtChannelAnalogInputMcpplus.Text) > MCPPLUS_MAXCH Then txtChannelAnalogInputMcpplus.Text = MCPPLUS_MAXCH
 
         If Me.IsHandleCreated Then
             Call UpdateResultAnalogInputMcpplus(Val(txtAnalogInputMcpplus.Text), Val(txtChannelAnalogInputMcpplus.Text))
@@ -379,9 +379,9 @@ Partial Public Class frmWordFinder
     Private Sub txtCounterInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtCounterInputMcpplus.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtCounterInputMcpplus.Text) < 1 Then txtCounterInputMcpplus.Text = 1
-        If Val(txtCounterInputMcpplus.Text) > 127 _
-        Then txtCounterInputMcpplus.Text = 127
+        If Val(txtCounterInputMcpplus.Text) < MCPPLUS_MINADD Then txtCounterInputMcpplus.Text = MCPPLUS_MINADD
+        If Val(txtCounterInputMcpplus.Text) > MCPPLUS_MAXADD _
+        Then txtCounterInputMcpplus.Text = MCPPLUS_MAXADD
 
         If Me.IsHandleCreated Then
             ' The card and channel boxes of counter inputs are read together, so a change in
@@ -407,8 +407,8 @@ Partial Public Class frmWordFinder
     Private Sub txtChannelCounterInputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtChannelCounterInputMcpplus.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtChannelCounterInputMcpplus.Text) < 1 Then txtChannelCounterInputMcpplus.Text = 1
-        If Val(txtChannelCounterInputMcpplus.Text) > 4 Then txtChannelCounterInputMcpplus.Text = 4
+        If Val(txtChannelCounterInputMcpplus.Text) < MCPPLUS_MINCH Then txtChannelCounterInputMcpplus.Text = MCPPLUS_MINCH
+        If Val(txtChannelCounterInputMcpplus.Text) > MCPPLUS_MAXCH Then txtChannelCounterInputMcpplus.Text = MCPPLUS_MAXCH
 
         If Me.IsHandleCreated Then
             Call UpdateResultCounterInputMcpplus(Val(txtCounterInputMcpplus.Text), Val(txtChannelCounterInputMcpplus.Text))
@@ -432,9 +432,9 @@ Partial Public Class frmWordFinder
     Private Sub txtOutputMcpplus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtOutputMcpplus.TextChanged
         If Not smnuFinderWord.Checked Then Exit Sub
-        If Val(txtOutputMcpplus.Text) < 1 Then txtOutputMcpplus.Text = 1
-        If Val(txtOutputMcpplus.Text) > 127 _
-        Then txtOutputMcpplus.Text = 127
+        If Val(txtOutputMcpplus.Text) < MCPPLUS_MINADD Then txtOutputMcpplus.Text = MCPPLUS_MINADD
+        If Val(txtOutputMcpplus.Text) > MCPPLUS_MAXADD _
+        Then txtOutputMcpplus.Text = MCPPLUS_MAXADD
 
         If Me.IsHandleCreated Then
             Call UpdateResultOutputMcpplus(Val(txtOutputMcpplus.Text))

@@ -13,8 +13,8 @@ Partial Public Class frmWordFinder
         ' "1500" becomes "1000". Option Strict Off lets the Integer be assigned to Text. Writing
         ' Text raises TextChanged again, and that nested pass finds the value in range. As a
         ' result, a clamped entry is refreshed twice, both times with the clamped value.
-        If Val(txtVirtualMcpplus.Text) < 1 Then txtVirtualMcpplus.Text = 1
-        If Val(txtVirtualMcpplus.Text) > 1000 Then txtVirtualMcpplus.Text = 1000
+        If Val(txtVirtualMcpplus.Text) < MCPPLUS_MINV Then txtVirtualMcpplus.Text = MCPPLUS_MINV
+        If Val(txtVirtualMcpplus.Text) > MCPPLUS_MAXV Then txtVirtualMcpplus.Text = MCPPLUS_MAXV
         ' IsHandleCreated is false while the designer code sets the initial Text, so no result is
         ' computed before the form exists.
         If Me.IsHandleCreated Then UpdateResultVirtualMcpplus(CInt(Val(txtVirtualMcpplus.Text)), 0, 0)
@@ -45,11 +45,11 @@ Partial Public Class frmWordFinder
         ' chkCounterMcpplus_Click repeats these same limits, so both places must change together.
         If chkCounterMcpplus.Checked = False Then
             ' The counter lower bound is 0, and empty text is also reset to "0".
-            If Val(txtCounterMcpplus.Text) <= 0 Then txtCounterMcpplus.Text = 0
-            If Val(txtCounterMcpplus.Text) > 511 Then txtCounterMcpplus.Text = 511
+            If Val(txtCounterMcpplus.Text) <= MCPPLUS_MINC8 Then txtCounterMcpplus.Text = MCPPLUS_MINC8
+            If Val(txtCounterMcpplus.Text) > MCPPLUS_MAXC8 Then txtCounterMcpplus.Text = MCPPLUS_MAXC8
         Else
-            If Val(txtCounterMcpplus.Text) <= 0 Then txtCounterMcpplus.Text = 0
-            If Val(txtCounterMcpplus.Text) > 510 Then txtCounterMcpplus.Text = 510
+            If Val(txtCounterMcpplus.Text) <= MCPPLUS_MINC16 Then txtCounterMcpplus.Text = MCPPLUS_MINC16
+            If Val(txtCounterMcpplus.Text) > MCPPLUS_MAXC16 Then txtCounterMcpplus.Text = MCPPLUS_MAXC16
         End If
         If Me.IsHandleCreated Then UpdateResultCounterMcpplus(CInt(Val(txtCounterMcpplus.Text)))
     End Sub
@@ -60,7 +60,7 @@ Partial Public Class frmWordFinder
                 ' In source mode the counter is driven by the hex word box. The trailing "&" makes
                 ' Val read the hex as a Long, so "FFFF" compares as 65535 rather than as a
                 ' negative Integer. The limit is &H700 = 1792.
-                If Val("&H" & txtHexWordCounterMcpplus.Text & "&") > 1792 Then txtHexWordCounterMcpplus.Text = "0700"
+                If Val("&H" & txtHexWordCounterMcpplus.Text & "&") > MCPPLUS_MAXWORDC Then txtHexWordCounterMcpplus.Text = "0700"
             Else
                 ' With the box checked, the top word drops by one to &H6FF = 1791. This matches
                 ' the counter limit falling from 511 to 510.
@@ -73,11 +73,11 @@ Partial Public Class frmWordFinder
             If chkCounterMcpplus.Checked = False Then
                 ' Here only values below zero are replaced, unlike the TextChanged handler, which
                 ' also replaces 0 and empty text.
-                If Val(txtCounterMcpplus.Text) < 0 Then txtCounterMcpplus.Text = 0
-                If Val(txtCounterMcpplus.Text) > 511 Then txtCounterMcpplus.Text = 511
+                If Val(txtCounterMcpplus.Text) < MCPPLUS_MINC8 Then txtCounterMcpplus.Text = MCPPLUS_MINC8
+                If Val(txtCounterMcpplus.Text) > MCPPLUS_MAXC8 Then txtCounterMcpplus.Text = MCPPLUS_MAXC8
             Else
-                If Val(txtCounterMcpplus.Text) < 0 Then txtCounterMcpplus.Text = 0
-                If Val(txtCounterMcpplus.Text) > 510 Then txtCounterMcpplus.Text = 510
+                If Val(txtCounterMcpplus.Text) < MCPPLUS_MINC16 Then txtCounterMcpplus.Text = MCPPLUS_MINC16
+                If Val(txtCounterMcpplus.Text) > MCPPLUS_MAXC16 Then txtCounterMcpplus.Text = MCPPLUS_MAXC16
             End If
             UpdateResultCounterMcpplus(CInt(Val(txtCounterMcpplus.Text)))
         End If
@@ -101,8 +101,8 @@ Partial Public Class frmWordFinder
 
         ' Inputs on Dfcp accept 1–255, the same range as the Dfcp and Dfts outputs and the Dfts
         ' inputs.
-        If Val(txtInputDfcp.Text) < 1 Then txtInputDfcp.Text = 1
-        If Val(txtInputDfcp.Text) > 255 Then txtInputDfcp.Text = 255
+        If Val(txtInputDfcp.Text) < DFCP_MINADD Then txtInputDfcp.Text = DFCP_MINADD
+        If Val(txtInputDfcp.Text) > DFCP_MAXADD Then txtInputDfcp.Text = DFCP_MAXADD
         If Me.IsHandleCreated Then UpdateResultInputDfcp(CInt(Val(txtInputDfcp.Text)))
     End Sub
 
@@ -122,8 +122,8 @@ Partial Public Class frmWordFinder
     Private Sub txtOutputDfcp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOutputDfcp.TextChanged
         If smnuFinderWord.Checked = False Then Exit Sub
 
-        If Val(txtOutputDfcp.Text) < 1 Then txtOutputDfcp.Text = 1
-        If Val(txtOutputDfcp.Text) > 255 Then txtOutputDfcp.Text = 255
+        If Val(txtOutputDfcp.Text) < DFCP_MINADD Then txtOutputDfcp.Text = DFCP_MINADD
+        If Val(txtOutputDfcp.Text) > DFCP_MAXADD Then txtOutputDfcp.Text = DFCP_MAXADD
         If Me.IsHandleCreated Then UpdateResultOutputDfcp(CInt(Val(txtOutputDfcp.Text)))
     End Sub
 
@@ -143,9 +143,9 @@ Partial Public Class frmWordFinder
     Private Sub txtVirtualDfcp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtVirtualDfcp.TextChanged
         If smnuFinderWord.Checked = False Then Exit Sub
 
-        If Val(txtVirtualDfcp.Text) < 1 Then txtVirtualDfcp.Text = 1
+        If Val(txtVirtualDfcp.Text) < DFCP_MINV Then txtVirtualDfcp.Text = DFCP_MINV
         ' Dfcp virtual points go up to 2032, against 1000 for Mcpplus.
-        If Val(txtVirtualDfcp.Text) > 2032 Then txtVirtualDfcp.Text = 2032
+        If Val(txtVirtualDfcp.Text) > DFCP_MAXV Then txtVirtualDfcp.Text = DFCP_MAXV
         If Me.IsHandleCreated Then UpdateResultVirtualDfcp(CInt(Val(txtVirtualDfcp.Text)), 0, 0)
     End Sub
 
@@ -167,9 +167,9 @@ Partial Public Class frmWordFinder
 
         ' Registers and counters are zero-based, so 0 is kept and empty text becomes "0". Inputs,
         ' outputs and virtual points start at 1 instead.
-        If Val(txtRegisterDfcp.Text) <= 0 Then txtRegisterDfcp.Text = 0
+        If Val(txtRegisterDfcp.Text) <= DFCP_MINR Then txtRegisterDfcp.Text = DFCP_MINR
         ' Dfcp registers and counters both span 0–1023.
-        If Val(txtRegisterDfcp.Text) > 1023 Then txtRegisterDfcp.Text = 1023
+        If Val(txtRegisterDfcp.Text) > DFCP_MAXR Then txtRegisterDfcp.Text = DFCP_MAXR
         If Me.IsHandleCreated Then UpdateResultRegisterDfcp(CInt(Val(txtRegisterDfcp.Text)))
     End Sub
 
@@ -189,8 +189,8 @@ Partial Public Class frmWordFinder
     Private Sub txtCounterDfcp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCounterDfcp.TextChanged
         If smnuFinderWord.Checked = False Then Exit Sub
 
-        If Val(txtCounterDfcp.Text) <= 0 Then txtCounterDfcp.Text = 0
-        If Val(txtCounterDfcp.Text) > 1023 Then txtCounterDfcp.Text = 1023
+        If Val(txtCounterDfcp.Text) <= DFCP_MINC Then txtCounterDfcp.Text = DFCP_MINC
+        If Val(txtCounterDfcp.Text) > DFCP_MAXC Then txtCounterDfcp.Text = DFCP_MAXC
         If Me.IsHandleCreated Then UpdateResultCounterDfcp(CInt(Val(txtCounterDfcp.Text)))
     End Sub
 
@@ -210,8 +210,8 @@ Partial Public Class frmWordFinder
     Private Sub txtInputDfts_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtInputDfts.TextChanged
         If smnuFinderWord.Checked = False Then Exit Sub
 
-        If Val(txtInputDfts.Text) < 1 Then txtInputDfts.Text = 1
-        If Val(txtInputDfts.Text) > 255 Then txtInputDfts.Text = 255
+        If Val(txtInputDfts.Text) < DFTS_MINADD Then txtInputDfts.Text = DFTS_MINADD
+        If Val(txtInputDfts.Text) > DFTS_MAXADD Then txtInputDfts.Text = DFTS_MAXADD
         If Me.IsHandleCreated Then UpdateResultInputDfts(CInt(Val(txtInputDfts.Text)))
     End Sub
 
@@ -231,8 +231,8 @@ Partial Public Class frmWordFinder
     Private Sub txtOutputDfts_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOutputDfts.TextChanged
         If smnuFinderWord.Checked = False Then Exit Sub
 
-        If Val(txtOutputDfts.Text) < 1 Then txtOutputDfts.Text = 1
-        If Val(txtOutputDfts.Text) > 255 Then txtOutputDfts.Text = 255
+        If Val(txtOutputDfts.Text) < DFTS_MINADD Then txtOutputDfts.Text = DFTS_MINADD
+        If Val(txtOutputDfts.Text) > DFTS_MAXADD Then txtOutputDfts.Text = DFTS_MAXADD
         If Me.IsHandleCreated Then UpdateResultOutputDfts(CInt(Val(txtOutputDfts.Text)))
     End Sub
 
@@ -249,8 +249,8 @@ Partial Public Class frmWordFinder
     Private Sub txtIdDfck2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIdDfck2.TextChanged
         ' Unlike the point boxes above, the Dfck2 and Dfcl handlers are not gated on the menu
         ' mode, so they clamp and refresh in either mode.
-        If Val(txtIdDfck2.Text) < 1 Then txtIdDfck2.Text = 1
-        If Val(txtIdDfck2.Text) > 8 Then txtIdDfck2.Text = 8
+        If Val(txtIdDfck2.Text) < DFCK2_MINID Then txtIdDfck2.Text = DFCK2_MINID
+        If Val(txtIdDfck2.Text) > DFCK2_MAXID Then txtIdDfck2.Text = DFCK2_MAXID
         ' Both Dfck2 boxes are read on every change; Val reads the leading digits of each. Each
         ' box's own handler keeps its value within range: 1–8 for the id and 1–20 for the zone.
         If Me.IsHandleCreated Then UpdateResultInputDfck2(CInt(Val(txtIdDfck2.Text)), CInt(Val(txtZoneDfck2.Text)))
@@ -266,8 +266,8 @@ Partial Public Class frmWordFinder
         txtZoneDfck2.SelectAll()
     End Sub
     Private Sub txtZoneDfck2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZoneDfck2.TextChanged
-        If Val(txtZoneDfck2.Text) < 1 Then txtZoneDfck2.Text = 1
-        If Val(txtZoneDfck2.Text) > 20 Then txtZoneDfck2.Text = 20
+        If Val(txtZoneDfck2.Text) < DFCK2_MINZONE Then txtZoneDfck2.Text = DFCK2_MINZONE
+        If Val(txtZoneDfck2.Text) > DFCK2_MAXZONE Then txtZoneDfck2.Text = DFCK2_MAXZONE
         If Me.IsHandleCreated Then UpdateResultInputDfck2(CInt(Val(txtIdDfck2.Text)), CInt(Val(txtZoneDfck2.Text)))
     End Sub
     ''' <summary>
@@ -289,8 +289,8 @@ Partial Public Class frmWordFinder
         txtIdDfcl.SelectAll()
     End Sub
     Private Sub txtIdDfcl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIdDfcl.TextChanged
-        If Val(txtIdDfcl.Text) < 1 Then txtIdDfcl.Text = 1
-        If Val(txtIdDfcl.Text) > 15 Then txtIdDfcl.Text = 15
+        If Val(txtIdDfcl.Text) < DFCL_MINID Then txtIdDfcl.Text = DFCL_MINID
+        If Val(txtIdDfcl.Text) > DFCL_MAXID Then txtIdDfcl.Text = DFCL_MAXID
         ' All three Dfcl boxes are read on every change. Their own handlers keep the id within
         ' 1–15, the zone within 1–4 and the point within 1–8.
         If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(Val(txtIdDfcl.Text)), CInt(Val(txtZoneDfcl.Text)), CInt(Val(txtPointDfcl.Text)))
@@ -306,8 +306,8 @@ Partial Public Class frmWordFinder
         txtZoneDfcl.SelectAll()
     End Sub
     Private Sub txtZoneDfcl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZoneDfcl.TextChanged
-        If Val(txtZoneDfcl.Text) < 1 Then txtZoneDfcl.Text = 1
-        If Val(txtZoneDfcl.Text) > 4 Then txtZoneDfcl.Text = 4
+        If Val(txtZoneDfcl.Text) < DFCL_MINZONE Then txtZoneDfcl.Text = DFCL_MINZONE
+        If Val(txtZoneDfcl.Text) > DFCL_MAXZONE Then txtZoneDfcl.Text = DFCL_MAXZONE
         If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(Val(txtIdDfcl.Text)), CInt(Val(txtZoneDfcl.Text)), CInt(Val(txtPointDfcl.Text)))
     End Sub
     Private Sub txtPointDfcl_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPointDfcl.Enter
@@ -321,8 +321,8 @@ Partial Public Class frmWordFinder
         txtPointDfcl.SelectAll()
     End Sub
     Private Sub txtPointDfcl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPointDfcl.TextChanged
-        If Val(txtPointDfcl.Text) < 1 Then txtPointDfcl.Text = 1
-        If Val(txtPointDfcl.Text) > 8 Then txtPointDfcl.Text = 8
+        If Val(txtPointDfcl.Text) < DFCL_MINPOINT Then txtPointDfcl.Text = DFCL_MINPOINT
+        If Val(txtPointDfcl.Text) > DFCL_MAXPOINT Then txtPointDfcl.Text = DFCL_MAXPOINT
         If Me.IsHandleCreated Then UpdateResultInputDfcl(CInt(Val(txtIdDfcl.Text)), CInt(Val(txtZoneDfcl.Text)), CInt(Val(txtPointDfcl.Text)))
     End Sub
     ''' <summary>
