@@ -1,5 +1,6 @@
 Partial Class frmWordFinder
     Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code"
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -3153,4 +3154,5 @@ Partial Class frmWordFinder
         Me.PerformLayout()
 
     End Sub
+#End Region
 End Class

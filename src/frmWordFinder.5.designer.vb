@@ -1,4 +1,0 @@
-Partial Class frmWordFinder
-    Inherits System.Windows.Forms.Form
-
-End Class

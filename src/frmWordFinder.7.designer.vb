@@ -1,6 +1,0 @@
-Partial Class frmWordFinder
-    Inherits System.Windows.Forms.Form
-#Region "Windows Form Designer generated code"
-
-#End Region
-End Class
