@@ -4,15 +4,6 @@ Option Explicit On
 Partial Public Class frmWordFinder
     Inherits System.Windows.Forms.Form
 
-#Region "TextBox - Dfcp / Dfts"
-    ' 
-    ' 
-    ' 
-    ' 
-#End Region
-    '-----
-    '-----
-
 #Region "TextBox - Mcpplus"
     ''' <summary>
     ''' On leaving the box, raises the Mcpplus virtual word to at least 0202 hex (514) and writes
