@@ -180,13 +180,13 @@ Module modFunction
         End If
     End Sub
 
-    Sub UpdateResultCounterMcpplus(ByVal Input As Integer)
+    Sub UpdateResultCounterMcpplus(ByVal Counter As Integer)
         If (frmWordFinder.smnuFinderWord.Checked = False) Then
             ' MCPPLUS_OFFSET_COUNTER is 1280, so counter 1 maps to word 1282 and back.
-            frmWordFinder.txtCounterMcpplus.Text = Input - MCPPLUS_OFFSET_COUNTER - 1
+            frmWordFinder.txtCounterMcpplus.Text = Counter - MCPPLUS_OFFSET_COUNTER - 1
         Else
-            frmWordFinder.txtDecWordCounterMcpplus.Text = Input + MCPPLUS_OFFSET_COUNTER + 1
-            frmWordFinder.txtHexWordCounterMcpplus.Text = Right("0000" & Hex(Input + MCPPLUS_OFFSET_COUNTER + 1), 4)
+            frmWordFinder.txtDecWordCounterMcpplus.Text = Counter + MCPPLUS_OFFSET_COUNTER + 1
+            frmWordFinder.txtHexWordCounterMcpplus.Text = Right("0000" & Hex(Counter + MCPPLUS_OFFSET_COUNTER + 1), 4)
         End If
     End Sub
 #End Region
@@ -355,7 +355,7 @@ Module modFunction
 
 #Region "Digital Function Calendar Function"
     Sub UpdateResultInputDfcl(ByVal ID As Integer, ByVal Zone As Integer, ByVal Point As Integer)
-        Dim I As Integer, Temp As Integer
+        Dim I As Integer, SetPoint2Column As Integer
         For I = 0 To frmWordFinder.dgvSetPoint.ColumnCount - 3
             If frmWordFinder.optDecDfcl.Checked = True Then
                 ' The winter and summer rows differ by &H200 (512) words, and each ID advances
@@ -368,17 +368,17 @@ Module modFunction
                 frmWordFinder.dgvSetPoint.Item(I, 1).Value = Right("0000" & Hex(DFCL_SETPOINTADD + I + 1024 * (ID - 1) + &H200), 4)
             End If
         Next
-        ' Temp keeps the index the first loop stopped at, which is ColumnCount - 2. The last
-        ' two columns therefore restart from &HA8FC. With the season word &HA8FE and the reset
-        ' word &HA8FF, they make a run of four consecutive words per ID.
-        Temp = I
-        For I = Temp To frmWordFinder.dgvSetPoint.ColumnCount - 1
+        ' SetPoint2Column keeps the index the first loop stopped at, which is ColumnCount - 2.
+        ' The last two columns therefore restart from &HA8FC. With the season word &HA8FE and the
+        ' reset word &HA8FF, they make a run of four consecutive words per ID.
+        SetPoint2Column = I
+        For I = SetPoint2Column To frmWordFinder.dgvSetPoint.ColumnCount - 1
             If frmWordFinder.optDecDfcl.Checked = True Then
-                frmWordFinder.dgvSetPoint.Item(I, 0).Value = DFCL_SETPOINT2ADD + (I - Temp) + 1024 * (ID - 1)
-                frmWordFinder.dgvSetPoint.Item(I, 1).Value = DFCL_SETPOINT2ADD + (I - Temp) + 1024 * (ID - 1) + &H200
+                frmWordFinder.dgvSetPoint.Item(I, 0).Value = DFCL_SETPOINT2ADD + (I - SetPoint2Column) + 1024 * (ID - 1)
+                frmWordFinder.dgvSetPoint.Item(I, 1).Value = DFCL_SETPOINT2ADD + (I - SetPoint2Column) + 1024 * (ID - 1) + &H200
             Else
-                frmWordFinder.dgvSetPoint.Item(I, 0).Value = Right("0000" & Hex(DFCL_SETPOINT2ADD + (I - Temp) + 1024 * (ID - 1)), 4)
-                frmWordFinder.dgvSetPoint.Item(I, 1).Value = Right("0000" & Hex(DFCL_SETPOINT2ADD + (I - Temp) + 1024 * (ID - 1) + &H200), 4)
+                frmWordFinder.dgvSetPoint.Item(I, 0).Value = Right("0000" & Hex(DFCL_SETPOINT2ADD + (I - SetPoint2Column) + 1024 * (ID - 1)), 4)
+                frmWordFinder.dgvSetPoint.Item(I, 1).Value = Right("0000" & Hex(DFCL_SETPOINT2ADD + (I - SetPoint2Column) + 1024 * (ID - 1) + &H200), 4)
             End If
         Next
         Dim N As Integer = 0
